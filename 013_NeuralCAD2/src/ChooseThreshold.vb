@@ -1,0 +1,53 @@
+Partial Public Class ChooseThreshold
+
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Private Sub cmdOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOk.Click
+        Dim iopt As Boolean = True
+
+        ' Only the chosen flag is set to 1; other flags keep their earlier values.
+        If OptionLinear.Checked = iopt Then
+            m_iLinearFlag = 1
+            dGLinearSlope = LinearSlope.Text
+            GoTo fineOk
+        ElseIf OptionRamp.Checked = iopt Then
+            m_iRampFlag = 1
+            dGRampBoundary = RampBoundary.Text
+            GoTo fineOk
+        ElseIf OptionStep.Checked = iopt Then
+            m_iStepFlag = 1
+            dGStepUpperBoundary = StepUpperBoundary.Text
+            dGStepLowerBoundary = StepLowerBoundary.Text
+            GoTo fineOk
+        ElseIf OptionLogistic.Checked = iopt Then
+            m_iLogisticFlag = 1
+            GoTo fineOk
+        ElseIf OptionTanh.Checked = iopt Then
+            m_iTanhFlag = 1
+            GoTo fineOk
+        ElseIf OptionRatioSquares.Checked = iopt Then
+            m_iRatioSquaresFlag = 1
+            GoTo fineOk
+        Else
+            ' With no option checked, logistic is used, matching the load default.
+            m_iLogisticFlag = 1
+        End If
+
+fineOk:
+
+        ' Hiding rather than closing keeps the form and its entries for the next showing.
+        Me.Hide()
+
+    End Sub
+
+    Private Sub ChooseThreshold_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        'Set logistic as standard
+        OptionLogistic.Checked = True
+
+    End Sub
+End Class

@@ -1,0 +1,68 @@
+Option Strict Off
+Option Explicit On
+Public Class EncodeBPN
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+    End Sub
+
+    Private Sub cmdBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBack.Click
+        Dim cmdB As New ChooseNetwork
+
+        Me.Hide()
+        cmdB.Show()
+    End Sub
+
+    Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
+        Dim i As Integer
+
+        i = MsgBox("Are you sure you wish to exit?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, "Cancel")
+        If i = MsgBoxResult.Yes Then
+            Windows.Forms.Application.Exit()
+        End If
+    End Sub
+
+    Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click
+        Dim iFlag As Boolean = True
+        Dim cD As New ChooseThreshold
+        Dim cW As New EncodeWindow
+        Dim cE As New EncodeDataEntry
+        Dim cT As New TrainingFiles
+
+        ' CInt and CDbl throw on blank or non-numeric text, leaving earlier globals already
+        ' overwritten; CInt rounds halves to even, so "2.5" becomes 2.
+        m_iGInputVectorSize = CInt(InputSize.Text)
+        m_iGHiddenLayerSize = CInt(HiddenSize.Text)
+        m_iGOutputVectorSize = CInt(OutputSize.Text)
+        dGInputScale = CDbl(InputScale.Text)
+        dGOutputScale = CDbl(OutputScale.Text)
+        dGAlpha = CDbl(Alpha.Text)
+        dGBeta = CDbl(Beta.Text)
+        dGErrorThreshold = CDbl(ErrorThreshold.Text)
+        iGMaxIterations = CInt(MaxIterations.Text)
+        ' Blocks until ChooseThreshold closes; the flags tested below are read only after it.
+        cD.ShowDialog()
+        If iGChangeParameters = iFlag Then
+            Me.Hide()
+            cW.Show()
+        Else
+            ' If the flag is neither 1 nor 2, this form stays shown and nothing opens.
+            If m_iGInputFlag = 1 Then
+                cE.Show()
+                Me.Hide()
+            End If
+            If m_iGInputFlag = 2 Then
+                cT.Show()
+                Me.Hide()
+            End If
+        End If
+
+    End Sub
+
+
+End Class
