@@ -165,6 +165,137 @@ namespace MSGrid
 
         [DispId(-550)]
         void Refresh();
+
+        [DispId(0)]
+        string _Text { [return: MarshalAs(UnmanagedType.BStr)] get; [param: MarshalAs(UnmanagedType.BStr)] set; }
+
+        [DispId(1)]
+        string Text { [return: MarshalAs(UnmanagedType.BStr)] get; [param: MarshalAs(UnmanagedType.BStr)] set; }
+
+        [DispId(2)]
+        string FontName { [return: MarshalAs(UnmanagedType.BStr)] get; [param: MarshalAs(UnmanagedType.BStr)] set; }
+
+        [DispId(3)]
+        float FontSize { get; set; }
+
+        [DispId(4)]
+        bool FontBold { get; set; }
+
+        [DispId(5)]
+        bool FontItalic { get; set; }
+
+        [DispId(6)]
+        bool FontStrikethru { get; set; }
+
+        [DispId(7)]
+        bool FontUnderline { get; set; }
+
+        [DispId(8)]
+        short Rows { get; set; }
+
+        [DispId(9)]
+        short Cols { get; set; }
+
+        [DispId(10)]
+        short FixedRows { get; set; }
+
+        [DispId(11)]
+        short FixedCols { get; set; }
+
+        [DispId(12)]
+        short Row { get; set; }
+
+        [DispId(13)]
+        short Col { get; set; }
+
+        [DispId(14)]
+        ScrollbarsConstants ScrollBars { get; set; }
+
+        [DispId(15)]
+        bool CellSelected { get; set; }
+
+        [DispId(16)]
+        string Clip { [return: MarshalAs(UnmanagedType.BStr)] get; [param: MarshalAs(UnmanagedType.BStr)] set; }
+
+        [DispId(17)]
+        short SelStartRow { get; set; }
+
+        [DispId(18)]
+        short SelEndRow { get; set; }
+
+        [DispId(19)]
+        short SelStartCol { get; set; }
+
+        [DispId(20)]
+        short SelEndCol { get; set; }
+
+        [DispId(21)]
+        stdole.IPictureDisp Picture { get; set; }
+
+        [DispId(22)]
+        bool GridLines { get; set; }
+
+        [DispId(23)]
+        short TopRow { get; set; }
+
+        [DispId(24)]
+        short LeftCol { get; set; }
+
+        [DispId(25)]
+        bool HighLight { get; set; }
+
+        [DispId(26)]
+        short GridLineWidth { get; set; }
+
+        [DispId(-501)]
+        uint BackColor { get; set; }
+
+        [DispId(-513)]
+        uint ForeColor { get; set; }
+
+        [DispId(-514)]
+        bool Enabled { get; set; }
+
+        [DispId(-515)]
+        int hWnd { get; set; }
+
+        [DispId(-512)]
+        stdole.IFontDisp Font { get; set; }
+
+        [DispId(27)]
+        FillStyleConstants FillStyle { get; set; }
+
+        [DispId(28)]
+        BorderStyleConstants BorderStyle { get; set; }
+
+        [DispId(39)]
+        MousePointerConstants MousePointer { get; set; }
+
+        [DispId(40)]
+        stdole.IPictureDisp MouseIcon { get; set; }
+
+        int get_RowHeight(short Index);
+
+        void set_RowHeight(short Index, int p1);
+    }
+
+    /// <summary>
+    /// The coclass interface: it carries the default interface's id, and new on it creates a
+    /// GridClass.
+    /// </summary>
+    [Guid("F4392540-0CFE-101B-B22E-00AA0037B2FC")]
+    [CoClass(typeof(GridClass))]
+    [ComImport]
+    public interface Grid : IGridCtrl, GridEvents_Event
+    {
+    }
+
+    /// <summary>
+    /// Empty: the provider's add_ and remove_ methods stand for its events.
+    /// </summary>
+    [ComEventInterface(typeof(GridEvents), typeof(GridEvents_EventProvider))]
+    public interface GridEvents_Event
+    {
     }
 }
 namespace MSGrid

@@ -570,7 +570,7 @@ namespace AxMSGrid
                     throw new AxHost.InvalidActiveXStateException("Picture", AxHost.ActiveXInvokeKind.PropertySet);
                 }
                 // The Image is converted to an IPictureDisp before it is handed to the control.
-                this.ocx.Picture = ((StdType.IPictureDisp)(AxHost.GetIPictureFromPicture(value)));
+                this.ocx.Picture = ((stdole.IPictureDisp)(AxHost.GetIPictureFromPicture(value)));
             }
         }
 
@@ -834,7 +834,7 @@ namespace AxMSGrid
                 if ((ocx != null))
                 {
                     // Pushed as an IFontDisp only when the control exists.
-                    this.ocx.Font = ((StdType.IFontDisp)(AxHost.GetIFontFromFont(value)));
+                    this.ocx.Font = ((stdole.IFontDisp)(AxHost.GetIFontFromFont(value)));
                 }
             }
         }
@@ -924,7 +924,7 @@ namespace AxMSGrid
                 {
                     throw new AxHost.InvalidActiveXStateException("MouseIcon", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.MouseIcon = ((StdType.IPictureDisp)(AxHost.GetIPictureFromPicture(value)));
+                this.ocx.MouseIcon = ((stdole.IPictureDisp)(AxHost.GetIPictureFromPicture(value)));
             }
         }
 
