@@ -693,4 +693,14 @@ namespace prjSCGrid
 		void SearchResult([In]System.Int16 IdSearch,[In,Out]ref System.Int16 Pos);
 	}
 	#endregion
+	#region __SCGrid_Event
+	/// <summary>
+	/// Events of SCGrid as .NET events. It stays empty: __SCGrid_EventProvider subscribes the
+	/// handlers through its add_ and remove_ methods, which cannot implement interface events.
+	/// </summary>
+	[ComEventInterface(typeof(__SCGrid), typeof(__SCGrid_EventProvider))]
+	public interface __SCGrid_Event
+	{
+	}
+	#endregion
 }

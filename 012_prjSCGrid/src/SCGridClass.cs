@@ -816,5 +816,559 @@ namespace prjSCGrid {
         [DispId(0x600303c2)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern bool GetCellFromXY([In()] short x, [In()] short y, [In()] [Out()] ref short Row, [In()] [Out()] ref short Col);
+        
+        [DispId(0x68030297)]
+        public virtual extern string ADOConnection {
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            [param: MarshalAs(UnmanagedType.BStr)]
+            set;
+        }
+        
+        [DispId(0x68030296)]
+        public virtual extern object ADOFilter {
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [return: MarshalAs(UnmanagedType.Struct)]
+            get;
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            [param: MarshalAs(UnmanagedType.Struct)]
+            set;
+        }
+        
+        [DispId(0x68030295)]
+        [IndexerName("ADOUseAsField")]
+        public virtual extern short this[[In()] scTextOrKey eType, [In()] short Col] {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(-501)]
+        public virtual extern uint BackColor {
+            [TypeLibFunc(((short)(512)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [return: ComAliasName("stdole.OLE_COLOR")]
+            get;
+            [TypeLibFunc(((short)(512)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            [param: ComAliasName("stdole.OLE_COLOR")]
+            set;
+        }
+        
+        [DispId(0x68030293)]
+        public virtual extern uint BackColorSel {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [return: ComAliasName("stdole.OLE_COLOR")]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            [param: ComAliasName("stdole.OLE_COLOR")]
+            set;
+        }
+        
+        [DispId(-504)]
+        public virtual extern scBorderStyleEnum BorderStyle {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x68030291)]
+        public virtual extern bool CaptionEnabled {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x68030277)]
+        public virtual extern short Cols {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x68030270)]
+        public virtual extern scAlignTextEnum CommonTextAlign {
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x6803026f)]
+        public virtual extern short CurrentCol {
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x6803026e)]
+        public virtual extern int CurrentRow {
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x6803026d)]
+        public virtual extern int CustomhWnd {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x6803026a)]
+        public virtual extern uint DefaultBkColor {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [return: ComAliasName("stdole.OLE_COLOR")]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            [param: ComAliasName("stdole.OLE_COLOR")]
+            set;
+        }
+        
+        [DispId(0x68030269)]
+        public virtual extern uint DefaultForeColor {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [return: ComAliasName("stdole.OLE_COLOR")]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            [param: ComAliasName("stdole.OLE_COLOR")]
+            set;
+        }
+        
+        [DispId(0x68030268)]
+        public virtual extern short DefaultHeight {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x68030267)]
+        public virtual extern uint DefaultLineColor {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [return: ComAliasName("stdole.OLE_COLOR")]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            [param: ComAliasName("stdole.OLE_COLOR")]
+            set;
+        }
+        
+        [DispId(0x68030266)]
+        public virtual extern scAlignTextEnum DefaultTextAlign {
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x68030265)]
+        public virtual extern short DefaultWidth {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x68030262)]
+        public virtual extern short FirstCol {
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x68030261)]
+        public virtual extern short FirstRow {
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x68030260)]
+        public virtual extern short FixedCols {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x6803025f)]
+        public virtual extern short FixedRows {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x6803025e)]
+        public virtual extern scFocusEnum FocusRect {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x6803025c)]
+        public virtual extern uint ForeColorSel {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [return: ComAliasName("stdole.OLE_COLOR")]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            [param: ComAliasName("stdole.OLE_COLOR")]
+            set;
+        }
+        
+        [DispId(0x6803025b)]
+        public virtual extern scCellsEnum GridLines {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x6803025a)]
+        public virtual extern short GridLineWidth {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x68030258)]
+        public virtual extern short LastCol {
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x68030257)]
+        public virtual extern short LastRow {
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x68030256)]
+        public virtual extern uint MaskColor {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [return: ComAliasName("stdole.OLE_COLOR")]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            [param: ComAliasName("stdole.OLE_COLOR")]
+            set;
+        }
+        
+        [DispId(0x68030253)]
+        public virtual extern stdole.StdPicture Picture {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [return: MarshalAs(UnmanagedType.Interface)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            [param: MarshalAs(UnmanagedType.Interface)]
+            set;
+        }
+        
+        [DispId(0x68030252)]
+        public virtual extern scPictureModeEnum PictureMode {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x68030251)]
+        public virtual extern bool Redraw {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x68030250)]
+        public virtual extern scCellsEnum ResizeMode {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x6803024f)]
+        public virtual extern bool ResizingRows {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x68030248)]
+        public virtual extern short Rows {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x68030243)]
+        public virtual extern short SelLength {
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x68030242)]
+        public virtual extern short SelStart {
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x68030241)]
+        public virtual extern string SelText {
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            [param: MarshalAs(UnmanagedType.BStr)]
+            set;
+        }
+        
+        [DispId(0x68030240)]
+        public virtual extern short ScrollBarSize {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x6803023f)]
+        public virtual extern scScrollEnum ScrollHBar {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x6803023e)]
+        public virtual extern bool ScrollHEnabled {
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x6803023d)]
+        public virtual extern scScrollEnum ScrollVBar {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x6803023c)]
+        public virtual extern bool ScrollVEnabled {
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x6803023b)]
+        public virtual extern scCellsEnum SelectMode {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x6803023a)]
+        public virtual extern bool ShowSplit {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x68030235)]
+        public virtual extern short SplitCols {
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x68030230)]
+        public virtual extern int VirtualMax {
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x6803022f)]
+        public virtual extern int VirtualOffset {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+        }
+        
+        [DispId(0x6803022e)]
+        public virtual extern short VirtualPageSize {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x6803022d)]
+        public virtual extern scMaskModeEnum UseMask {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x6803022a)]
+        public virtual extern short ComboListCount {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+        }
+        
+        [DispId(0x68030229)]
+        public virtual extern short ComboListIndex {
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [TypeLibFunc(((short)(1024)))]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x68030228)]
+        public virtual extern short ComboNewIndex {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+        }
+        
+        [DispId(0x6803035d)]
+        public virtual extern scCellsEnum AdjustLast {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x6803035e)]
+        public virtual extern short Opacity {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(0x6803035f)]
+        public virtual extern scScrollBarStyleEnum ScrollBarStyle {
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
     }
 }

@@ -4,7 +4,7 @@ namespace prjSCGrid
     [System.Runtime.InteropServices.ComImport]
     [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     [System.Runtime.InteropServices.GuidAttribute("05FBB85B-9081-45e9-9FFB-FB1E7F697D34")]
-    public interface SCGrid___v1
+    public interface SCGrid
     {
         /// <summary>Provides access to the COM definition of a member</summary>
         [System.Runtime.InteropServices.DispIdAttribute(1745027735)]
