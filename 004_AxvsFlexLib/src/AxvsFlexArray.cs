@@ -4,6 +4,7 @@ using System.Runtime.InteropServices;
 using System.Drawing;
 using System.Windows.Forms;
 using System.Runtime.CompilerServices;
+using StdType = stdole;
 
 namespace AxvsFlexLib
 {

@@ -516,6 +516,13 @@ namespace vsFlexLib {
                     ref bool ShowMsgBox);
 
     /// <summary>
+    /// The OLE data object that the drag events pass. Declared by name only: nothing here calls a
+    /// member of it.
+    /// </summary>
+    public interface DataObject {
+    }
+
+    /// <summary>
     /// Dispatch interface _DvsFlexString 
     /// </summary>
     [System.Reflection.DefaultMemberAttribute("_Text")]
