@@ -1234,6 +1234,189 @@ namespace AxOWC
             }
         }
     }
+    
+    /// <summary>
+    /// Sink for the component's _DataSourceControlEvent callbacks: each wraps its event info in the
+    /// matching event class and raises the wrapper's event with the wrapper as sender.
+    /// </summary>
+    public class AxDataSourceControlEventMulticaster : OWC._DataSourceControlEvent
+    {
+        
+        private AxDataSourceControl parent;
+        
+        public AxDataSourceControlEventMulticaster(AxDataSourceControl parent)
+        {
+            this.parent = parent;
+        }
+        
+        public virtual void DataPageComplete(OWC.DSCEventInfo dSCEventInfo)
+        {
+            _DataSourceControlEvent_DataPageCompleteEvent dataPageCompleteEvent = new _DataSourceControlEvent_DataPageCompleteEvent(dSCEventInfo);
+            this.parent.RaiseOnDataPageComplete(this.parent, dataPageCompleteEvent);
+        }
+        
+        public virtual void DataError(OWC.DSCEventInfo dSCEventInfo)
+        {
+            _DataSourceControlEvent_DataErrorEvent dataErrorEvent = new _DataSourceControlEvent_DataErrorEvent(dSCEventInfo);
+            this.parent.RaiseOnDataError(this.parent, dataErrorEvent);
+        }
+        
+        public virtual void BeforeLastPage(OWC.DSCEventInfo dSCEventInfo)
+        {
+            _DataSourceControlEvent_BeforeLastPageEvent beforeLastPageEvent = new _DataSourceControlEvent_BeforeLastPageEvent(dSCEventInfo);
+            this.parent.RaiseOnBeforeLastPage(this.parent, beforeLastPageEvent);
+        }
+        
+        public virtual void BeforeNextPage(OWC.DSCEventInfo dSCEventInfo)
+        {
+            _DataSourceControlEvent_BeforeNextPageEvent beforeNextPageEvent = new _DataSourceControlEvent_BeforeNextPageEvent(dSCEventInfo);
+            this.parent.RaiseOnBeforeNextPage(this.parent, beforeNextPageEvent);
+        }
+        
+        public virtual void BeforePreviousPage(OWC.DSCEventInfo dSCEventInfo)
+        {
+            _DataSourceControlEvent_BeforePreviousPageEvent beforePreviousPageEvent = new _DataSourceControlEvent_BeforePreviousPageEvent(dSCEventInfo);
+            this.parent.RaiseOnBeforePreviousPage(this.parent, beforePreviousPageEvent);
+        }
+        
+        public virtual void BeforeFirstPage(OWC.DSCEventInfo dSCEventInfo)
+        {
+            _DataSourceControlEvent_BeforeFirstPageEvent beforeFirstPageEvent = new _DataSourceControlEvent_BeforeFirstPageEvent(dSCEventInfo);
+            this.parent.RaiseOnBeforeFirstPage(this.parent, beforeFirstPageEvent);
+        }
+        
+        public virtual void BeforeCollapse(OWC.DSCEventInfo dSCEventInfo)
+        {
+            _DataSourceControlEvent_BeforeCollapseEvent beforeCollapseEvent = new _DataSourceControlEvent_BeforeCollapseEvent(dSCEventInfo);
+            this.parent.RaiseOnBeforeCollapse(this.parent, beforeCollapseEvent);
+        }
+        
+        public virtual void BeforeExpand(OWC.DSCEventInfo dSCEventInfo)
+        {
+            _DataSourceControlEvent_BeforeExpandEvent beforeExpandEvent = new _DataSourceControlEvent_BeforeExpandEvent(dSCEventInfo);
+            this.parent.RaiseOnBeforeExpand(this.parent, beforeExpandEvent);
+        }
+        
+        public virtual void Current(OWC.DSCEventInfo dSCEventInfo)
+        {
+            _DataSourceControlEvent_CurrentEvent currentEvent = new _DataSourceControlEvent_CurrentEvent(dSCEventInfo);
+            this.parent.RaiseOnCurrent(this.parent, currentEvent);
+        }
+    }
+    
+    public class _DataSourceControlEvent_DataPageCompleteEvent
+    {
+        
+        public OWC.DSCEventInfo dSCEventInfo;
+        
+        public _DataSourceControlEvent_DataPageCompleteEvent(OWC.DSCEventInfo dSCEventInfo)
+        {
+            this.dSCEventInfo = dSCEventInfo;
+        }
+    }
+    
+    public class _DataSourceControlEvent_DataErrorEvent
+    {
+        
+        public OWC.DSCEventInfo dSCEventInfo;
+        
+        public _DataSourceControlEvent_DataErrorEvent(OWC.DSCEventInfo dSCEventInfo)
+        {
+            this.dSCEventInfo = dSCEventInfo;
+        }
+    }
+    
+    public class _DataSourceControlEvent_BeforeLastPageEvent
+    {
+        
+        public OWC.DSCEventInfo dSCEventInfo;
+        
+        public _DataSourceControlEvent_BeforeLastPageEvent(OWC.DSCEventInfo dSCEventInfo)
+        {
+            this.dSCEventInfo = dSCEventInfo;
+        }
+    }
+    
+    public class _DataSourceControlEvent_BeforeNextPageEvent
+    {
+        
+        public OWC.DSCEventInfo dSCEventInfo;
+        
+        public _DataSourceControlEvent_BeforeNextPageEvent(OWC.DSCEventInfo dSCEventInfo)
+        {
+            this.dSCEventInfo = dSCEventInfo;
+        }
+    }
+    
+    public class _DataSourceControlEvent_BeforePreviousPageEvent
+    {
+        
+        public OWC.DSCEventInfo dSCEventInfo;
+        
+        public _DataSourceControlEvent_BeforePreviousPageEvent(OWC.DSCEventInfo dSCEventInfo)
+        {
+            this.dSCEventInfo = dSCEventInfo;
+        }
+    }
+    
+    public class _DataSourceControlEvent_BeforeFirstPageEvent
+    {
+        
+        public OWC.DSCEventInfo dSCEventInfo;
+        
+        public _DataSourceControlEvent_BeforeFirstPageEvent(OWC.DSCEventInfo dSCEventInfo)
+        {
+            this.dSCEventInfo = dSCEventInfo;
+        }
+    }
+    
+    public class _DataSourceControlEvent_BeforeCollapseEvent
+    {
+        
+        public OWC.DSCEventInfo dSCEventInfo;
+        
+        public _DataSourceControlEvent_BeforeCollapseEvent(OWC.DSCEventInfo dSCEventInfo)
+        {
+            this.dSCEventInfo = dSCEventInfo;
+        }
+    }
+    
+    public class _DataSourceControlEvent_BeforeExpandEvent
+    {
+        
+        public OWC.DSCEventInfo dSCEventInfo;
+        
+        public _DataSourceControlEvent_BeforeExpandEvent(OWC.DSCEventInfo dSCEventInfo)
+        {
+            this.dSCEventInfo = dSCEventInfo;
+        }
+    }
+    
+    public class _DataSourceControlEvent_CurrentEvent
+    {
+        
+        public OWC.DSCEventInfo dSCEventInfo;
+        
+        public _DataSourceControlEvent_CurrentEvent(OWC.DSCEventInfo dSCEventInfo)
+        {
+            this.dSCEventInfo = dSCEventInfo;
+        }
+    }
+    
+    /// <summary>
+    /// Event class that the _NavigationEvent_ButtonClickEventHandler delegate names; no wrapper in
+    /// this part raises it.
+    /// </summary>
+    public class _NavigationEvent_ButtonClickEvent
+    {
+        
+        public OWC.NavButtonEnum navButton;
+        
+        public _NavigationEvent_ButtonClickEvent(OWC.NavButtonEnum navButton)
+        {
+            this.navButton = navButton;
+        }
+    }
 }
 
 #pragma warning restore 1591

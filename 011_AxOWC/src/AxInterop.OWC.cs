@@ -1097,4 +1097,118 @@ namespace AxOWC
             this.chartEventInfo = chartEventInfo;
         }
     }
+
+    public class IWebChartEvents_KeyPressEvent
+    {
+        public OWC.WCChartEventInfo chartEventInfo;
+
+        public IWebChartEvents_KeyPressEvent(OWC.WCChartEventInfo chartEventInfo)
+        {
+            this.chartEventInfo = chartEventInfo;
+        }
+    }
+
+    public class IWebChartEvents_KeyDownEvent
+    {
+        public OWC.WCChartEventInfo chartEventInfo;
+
+        public IWebChartEvents_KeyDownEvent(OWC.WCChartEventInfo chartEventInfo)
+        {
+            this.chartEventInfo = chartEventInfo;
+        }
+    }
+
+    public class IWebChartEvents_ClickEvent
+    {
+        public OWC.WCChartEventInfo chartEventInfo;
+
+        public IWebChartEvents_ClickEvent(OWC.WCChartEventInfo chartEventInfo)
+        {
+            this.chartEventInfo = chartEventInfo;
+        }
+    }
+
+    public class IWebChartEvents_DblClickEvent
+    {
+        public OWC.WCChartEventInfo chartEventInfo;
+
+        public IWebChartEvents_DblClickEvent(OWC.WCChartEventInfo chartEventInfo)
+        {
+            this.chartEventInfo = chartEventInfo;
+        }
+    }
+
+    /// <summary>
+    /// The chart's event sink: each callback wraps its event info in the matching class and raises
+    /// the wrapper's event with the wrapper as sender.
+    /// </summary>
+    public class AxChartSpaceEventMulticaster : OWC.IWebChartEvents
+    {
+        private AxChartSpace parent;
+
+        public AxChartSpaceEventMulticaster(AxChartSpace parent)
+        {
+            this.parent = parent;
+        }
+
+        public virtual void SelectionChange()
+        {
+            EventArgs e = new EventArgs();
+            parent.RaiseOnSelectionChange(parent, e);
+        }
+
+        public virtual void MouseUp(OWC.WCChartEventInfo chartEventInfo)
+        {
+            IWebChartEvents_MouseUpEvent e = new IWebChartEvents_MouseUpEvent(chartEventInfo);
+            parent.RaiseOnMouseUpEvent(parent, e);
+        }
+
+        public virtual void MouseMove(OWC.WCChartEventInfo chartEventInfo)
+        {
+            IWebChartEvents_MouseMoveEvent e = new IWebChartEvents_MouseMoveEvent(chartEventInfo);
+            parent.RaiseOnMouseMoveEvent(parent, e);
+        }
+
+        public virtual void MouseDown(OWC.WCChartEventInfo chartEventInfo)
+        {
+            IWebChartEvents_MouseDownEvent e = new IWebChartEvents_MouseDownEvent(chartEventInfo);
+            parent.RaiseOnMouseDownEvent(parent, e);
+        }
+
+        public virtual void KeyUp(OWC.WCChartEventInfo chartEventInfo)
+        {
+            IWebChartEvents_KeyUpEvent e = new IWebChartEvents_KeyUpEvent(chartEventInfo);
+            parent.RaiseOnKeyUpEvent(parent, e);
+        }
+
+        public virtual void KeyPress(OWC.WCChartEventInfo chartEventInfo)
+        {
+            IWebChartEvents_KeyPressEvent e = new IWebChartEvents_KeyPressEvent(chartEventInfo);
+            parent.RaiseOnKeyPressEvent(parent, e);
+        }
+
+        public virtual void KeyDown(OWC.WCChartEventInfo chartEventInfo)
+        {
+            IWebChartEvents_KeyDownEvent e = new IWebChartEvents_KeyDownEvent(chartEventInfo);
+            parent.RaiseOnKeyDownEvent(parent, e);
+        }
+
+        public virtual void Click(OWC.WCChartEventInfo chartEventInfo)
+        {
+            IWebChartEvents_ClickEvent e = new IWebChartEvents_ClickEvent(chartEventInfo);
+            parent.RaiseOnClickEvent(parent, e);
+        }
+
+        public virtual void DblClick(OWC.WCChartEventInfo chartEventInfo)
+        {
+            IWebChartEvents_DblClickEvent e = new IWebChartEvents_DblClickEvent(chartEventInfo);
+            parent.RaiseOnDblClick(parent, e);
+        }
+
+        public virtual void DataSetChange()
+        {
+            EventArgs e = new EventArgs();
+            parent.RaiseOnDataSetChange(parent, e);
+        }
+    }
 }
