@@ -6,11 +6,11 @@ namespace AxOWC
     using System.Windows.Forms;
 
     /// <summary>
-    /// The control's class id is in none of these files, so the id here is empty: a live
-    /// control needs it filled in. Its events reach the RaiseOn methods through
+    /// The class id follows the family's numbering (chart space 0002e500, data source control
+    /// 0002e530). Its events reach the RaiseOn methods through
     /// AxPivotTableEventMulticaster.
     /// </summary>
-    [AxHost.Clsid("{00000000-0000-0000-0000-000000000000}")]
+    [AxHost.Clsid("{0002e520-0000-0000-c000-000000000046}")]
     [DesignTimeVisible(true)]
     public class AxPivotTable : AxHost
     {
@@ -29,7 +29,7 @@ namespace AxOWC
         private IPivotControlEvents_ViewChangeEventHandler viewChange;
         private EventHandler selectionChange;
 
-        public AxPivotTable() : base("00000000-0000-0000-0000-000000000000")
+        public AxPivotTable() : base("0002e520-0000-0000-c000-000000000046")
         {
         }
 

@@ -6,11 +6,11 @@ namespace AxOWC
     using System.Windows.Forms;
 
     /// <summary>
-    /// The control's class id is in none of these files, so the id here is empty: a live
-    /// control needs it filled in. Its events reach the RaiseOn methods through
+    /// The class id follows the family's numbering (chart space 0002e500, data source control
+    /// 0002e530). Its events reach the RaiseOn methods through
     /// AxSpreadsheetEventMulticaster.
     /// </summary>
-    [AxHost.Clsid("{00000000-0000-0000-0000-000000000000}")]
+    [AxHost.Clsid("{0002e510-0000-0000-c000-000000000046}")]
     [DesignTimeVisible(true)]
     public class AxSpreadsheet : AxHost
     {
@@ -41,7 +41,7 @@ namespace AxOWC
         private IWebCalcEventSink_CalculateEventHandler calculate;
         private IWebCalcEventSink_BeforeCommandEventHandler beforeCommand;
 
-        public AxSpreadsheet() : base("00000000-0000-0000-0000-000000000000")
+        public AxSpreadsheet() : base("0002e510-0000-0000-c000-000000000046")
         {
         }
 
