@@ -43,7 +43,7 @@ Public Class EncodeBSB
 
         ' The entries are stored before branching, so every path below sees the current values.
         dGAlpha = Alpha.Text
-        iGInputVectorSize = InputSize.Text
+        m_iGInputVectorSize = InputSize.Text
         dGErrorThreshold = ErrorThreshold.Text
 
 
@@ -56,12 +56,12 @@ Public Class EncodeBSB
             Me.Hide()
             NewEncodeWindow.Show()
         Else
-            ' If iGInputFlag is neither 1 nor 2, no form opens and this step stays visible.
-            If iGInputFlag = 1 Then
+            ' If m_iGInputFlag is neither 1 nor 2, no form opens and this step stays visible.
+            If m_iGInputFlag = 1 Then
                 NewEncodeDataEntryForm.Show()
                 Me.Hide()
             End If
-            If iGInputFlag = 2 Then
+            If m_iGInputFlag = 2 Then
                 NewTrainingFiles.Show()
                 Me.Hide()
             End If

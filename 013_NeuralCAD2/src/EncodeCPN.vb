@@ -57,12 +57,12 @@ Public Class EncodeCPN
         fTrainingFile = New TrainingFiles
 
         'Assign 
-        iGInputVectorSize = CInt(InputSize.Text)
-        iGHiddenLayerSize = CInt(HiddenSize.Text)
-        iGOutputVectorSize = CInt(OutputSize.Text)
+        m_iGInputVectorSize = CInt(InputSize.Text)
+        m_iGHiddenLayerSize = CInt(HiddenSize.Text)
+        m_iGOutputVectorSize = CInt(OutputSize.Text)
         dGBeta = CDbl(Beta.Text)
         dGGamma = CDbl(Gamma.Text)
-        iGNumTimeSteps = CInt(NumberTimeSteps.Text)
+        m_iGNumTimeSteps = CInt(NumberTimeSteps.Text)
 
         If iGChangeParameters = bTrue Then
             'show fEncodeTrain here
@@ -73,14 +73,14 @@ Public Class EncodeCPN
             'or "TrainingFiles".  
 
             'If "Data Entry" is chosen Then
-            If iGInputFlag = 1 Then
+            If m_iGInputFlag = 1 Then
                 'Bring up EncodeDataEntry
                 fEncodeData.Show()
                 Me.Hide()
             End If
 
             'If "File Input" is chosen Then
-            If iGInputFlag = 2 Then
+            If m_iGInputFlag = 2 Then
                 'Bring up TrainingFiles
                 fTrainingFile.Show()
                 Me.Hide()

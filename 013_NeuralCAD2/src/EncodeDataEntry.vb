@@ -116,8 +116,8 @@ Public Class EncodeDataEntry
         Dim iCol As Integer
 
 
-        InputGrid.ColAllowEdit(1) = False
-        OutputGrid.ColAllowEdit(1) = False
+        InputGrid.set_ColAllowEdit(1, False)
+        OutputGrid.set_ColAllowEdit(1, False)
 
         ' One extra column holds the vector number: a size of 4 gives 5 columns.
         InputGrid.Cols = m_iGInputVectorSize + 1

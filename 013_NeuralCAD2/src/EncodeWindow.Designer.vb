@@ -38,6 +38,7 @@ Partial Class EncodeWindow
 		Me.cmdChangeParameters = New System.Windows.Forms.Button
 		Me.cmdStart = New System.Windows.Forms.Button
 		Me.cmdSaveNetwork = New System.Windows.Forms.Button
+		Me.cdlgSaveNetwork = New System.Windows.Forms.SaveFileDialog
 		Me.cmdStartOver = New System.Windows.Forms.Button
 		Me.cmdExit = New System.Windows.Forms.Button
 		Me.lblIter = New System.Windows.Forms.Label
@@ -312,6 +313,7 @@ Partial Class EncodeWindow
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents cmdStart As System.Windows.Forms.Button
     Friend WithEvents cmdSaveNetwork As System.Windows.Forms.Button
+    Friend WithEvents cdlgSaveNetwork As System.Windows.Forms.SaveFileDialog
     Friend WithEvents cmdStartOver As System.Windows.Forms.Button
     Friend WithEvents cmdExit As System.Windows.Forms.Button
     Friend WithEvents lblIter As System.Windows.Forms.Label

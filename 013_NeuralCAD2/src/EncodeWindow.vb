@@ -853,4 +853,49 @@ Public Class EncodeWindow
 		cmdSaveNetwork.Enabled = True
 	End Sub
 
+	''' <summary>
+	''' Writes the trained network to the file the user picks, in the order RecallDataEntry.InitGrids
+	''' reads it back: the type tag, the sizes, then the weights, matrices row by row from index 1.
+	''' </summary>
+	Private Sub cmdSaveNetwork_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+		Dim J As Integer
+
+		If cdlgSaveNetwork.ShowDialog() <> DialogResult.OK Then Exit Sub
+		FileOpen(3, cdlgSaveNetwork.FileName, OpenMode.Output)
+		If m_iEncodeBPNFlag = 1 Then
+			Write(3, "BPN", iG_n, iG_p, iG_q, dGInputScale, dGOutputScale)
+			WriteRows(v, iG_n, iG_p)
+			WriteRows(w, iG_p, iG_q)
+			For J = 1 To iG_p
+				Write(3, theta(J))
+			Next J
+			For J = 1 To iG_q
+				Write(3, Gamma(J))
+			Next J
+		ElseIf m_iEncodeBSBFlag = 1 Then
+			Write(3, "BSB", iG_n)
+			WriteRows(w, iG_n, iG_n)
+		ElseIf m_iEncodeCPNFlag = 1 Then
+			Write(3, "CPN", iG_n, iG_p, iG_q)
+			WriteRows(v, iG_n, iG_p)
+			WriteRows(w, iG_p, iG_q)
+		ElseIf m_iEncodeDAFlag = 1 Then
+			Write(3, "DA", iG_n)
+			WriteRows(wmatrix, iG_n, iG_n)
+		ElseIf m_iEncodeFAMFlag = 1 Then
+			Write(3, "FAM", iG_n, iG_p)
+			WriteRows(w, iG_n, iG_p)
+		End If
+		FileClose(3)
+	End Sub
+
+	Private Sub WriteRows(ByVal m As System.Array, ByVal iRows As Integer, ByVal iCols As Integer)
+		Dim I, J As Integer
+		For I = 1 To iRows
+			For J = 1 To iCols
+				Write(3, m.GetValue(I, J))
+			Next J
+		Next I
+	End Sub
+
 End Class
