@@ -33,6 +33,15 @@ Public Class ChooseNetwork
         ' The form is hidden, not closed, so it stays alive behind the screen it opens.
         Me.Hide()
 
+        ' 1 means manual entry, 2 means file entry.
+        If ManualEntry.Checked = TrueFlag Then
+            m_iGInputFlag = 1
+        End If
+
+        If FileEntry.Checked = TrueFlag Then
+            m_iGInputFlag = 2
+        End If
+
         ' Radio buttons in one group box are exclusive, so at most one network branch runs;
         ' with nothing checked, no screen opens.
         If ChoiceEncode.Checked = TrueFlag Then
@@ -100,15 +109,6 @@ Public Class ChooseNetwork
                 m_iGRecallBMFlag = 1
                 RecallDataEntryForm.Show()
             End If
-        End If
-
-        ' 1 means manual entry, 2 means file entry.
-        If ManualEntry.Checked = TrueFlag Then
-            m_iGInputFlag = 1
-        End If
-
-        If FileEntry.Checked = TrueFlag Then
-            m_iGInputFlag = 2
         End If
 
     End Sub

@@ -31,31 +31,32 @@ Public Class RecallDataEntry
 
     End Sub
     Private Sub cmdEnterData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEnterData.Click
-        Dim i, j As Integer
+        Dim i, j, iNumVectors As Integer
         Dim bVectorIntegerFlag As Boolean = True
 
         If m_iGInputFlag = 2 Then
             FileOpen(2, m_sGInputVectorFile, OpenMode.Input)
             ' Takes the first item of the input file, so the vector reads below start at the
             ' second item.
-            Input(2, j)
+            Input(2, iNumVectors)
         End If
 
-        If cmdCheckRecord.Checked = 1 Then
+        If cmdCheckRecord.Checked = True Then
+            sInputDataFile = InputFile.Text
+            sOutputDataFile = OutputFile.Text
             FileOpen(3, sInputDataFile, OpenMode.Output)
             FileOpen(4, sOutputDataFile, OpenMode.Output)
         End If
 
+nextvector:
         If m_iGRecallBPNFlag = 1 Then
             Dim BPNinput(m_iGRecall_n) As Double
 
             For i = 1 To m_iGRecall_n
                 'input BPN input vector
                 If m_iGInputFlag = 2 Then
-                    Input(2, BPNinput(i))
-                    ' EOF is tested after the read, so the read that takes the file's last value
-                    ' jumps to done before that vector is used.
                     If EOF(2) Then GoTo done
+                    Input(2, BPNinput(i))
                 End If
 
                 If m_iGInputFlag = 1 Then
@@ -66,7 +67,7 @@ Public Class RecallDataEntry
                     BPNinput(i) = InputDataGrid.CtlText
                 End If
 
-                If cmdCheckRecord.Checked = 1 Then
+                If cmdCheckRecord.Checked = True Then
                     Write(3, BPNinput(i))
                 End If
             Next i
@@ -120,7 +121,7 @@ Public Class RecallDataEntry
                 ' shows as ".5".
                 OutputDataGrid.CtlText = Format(m_dGRecall_output(i), "#.######")
 
-                If cmdCheckRecord.Checked = 1 Then
+                If cmdCheckRecord.Checked = True Then
                     Write(4, m_dGRecall_output(i))
                 End If
 
@@ -138,15 +139,15 @@ Public Class RecallDataEntry
             'input BSB input vector
             For i = 1 To m_iGRecall_n
                 If m_iGInputFlag = 2 Then
-                    Input(2, BSBinput(i))
                     If EOF(2) Then GoTo done
+                    Input(2, BSBinput(i))
                 End If
                 If m_iGInputFlag = 1 Then
                     InputDataGrid.Row = 1
                     InputDataGrid.Col = i
                     BSBinput(i) = InputDataGrid.CtlText
                 End If
-                If cmdCheckRecord.Checked = 1 Then
+                If cmdCheckRecord.Checked = True Then
                     Write(3, BSBinput(i))
                 End If
 
@@ -194,10 +195,10 @@ Public Class RecallDataEntry
             Next i
 
             For i = 1 To m_iGRecall_n
-                OutputDataGrid.Row = 0
+                OutputDataGrid.Row = 1
                 OutputDataGrid.Col = i
                 OutputDataGrid.CtlText = Str(m_dGRecall_a(i))
-                If cmdCheckRecord.Checked = 1 Then
+                If cmdCheckRecord.Checked = True Then
                     Write(4, m_dGRecall_a(i))
                 End If
             Next i
@@ -211,15 +212,15 @@ Public Class RecallDataEntry
 
             For i = 1 To m_iGRecall_n
                 If m_iGInputFlag = 2 Then
-                    Input(2, CPNinput(i))
                     If EOF(2) Then GoTo done
+                    Input(2, CPNinput(i))
                 End If
                 If m_iGInputFlag = 1 Then
                     InputDataGrid.Row = 1
                     InputDataGrid.Col = i
                     CPNinput(i) = InputDataGrid.CtlText
                 End If
-                If cmdCheckRecord.Checked = 1 Then
+                If cmdCheckRecord.Checked = True Then
                     Write(3, CPNinput(i))
                 End If
             Next i
@@ -260,10 +261,10 @@ Public Class RecallDataEntry
 
             'output array
             For i = 1 To m_iGRecall_q
-                OutputDataGrid.Row = 0
+                OutputDataGrid.Row = 1
                 OutputDataGrid.Col = i
                 OutputDataGrid.CtlText = Str(m_dGRecall_c(i))
-                If cmdCheckRecord.Checked = 1 Then
+                If cmdCheckRecord.Checked = True Then
                     Write(4, m_dGRecall_c(i))
                 End If
             Next i
@@ -277,15 +278,15 @@ Public Class RecallDataEntry
 
             For i = 1 To m_iGRecall_n
                 If m_iGInputFlag = 2 Then
-                    Input(2, DAinput(i))
                     If EOF(2) Then GoTo done
+                    Input(2, DAinput(i))
                 End If
                 If m_iGInputFlag = 1 Then
                     InputDataGrid.Row = 1
                     InputDataGrid.Col = i
                     DAinput(i) = InputDataGrid.CtlText
                 End If
-                If cmdCheckRecord.Checked = 1 Then
+                If cmdCheckRecord.Checked = True Then
                     Write(3, DAinput(i))
                 End If
             Next i
@@ -322,7 +323,7 @@ Public Class RecallDataEntry
                 OutputDataGrid.Col = i
                 OutputDataGrid.CtlText = Str(m_iGRecall_output(i))
 
-                If cmdCheckRecord.Checked = 1 Then
+                If cmdCheckRecord.Checked = True Then
                     Write(4, m_iGRecall_output(i))
                 End If
             Next i
@@ -370,15 +371,15 @@ Public Class RecallDataEntry
 
             For i = 1 To k
                 If m_iGInputFlag = 2 Then
-                    Input(2, FAMinput(i))
                     If EOF(2) Then GoTo done
+                    Input(2, FAMinput(i))
                 End If
                 If m_iGInputFlag = 1 Then
                     InputDataGrid.Row = 1
                     InputDataGrid.Col = i
                     FAMinput(i) = InputDataGrid.CtlText
                 End If
-                If cmdCheckRecord.Checked = 1 Then
+                If cmdCheckRecord.Checked = True Then
                     Write(3, FAMinput(i))
                 End If
             Next i
@@ -430,7 +431,7 @@ Public Class RecallDataEntry
                 OutputDataGrid.Row = 1
                 OutputDataGrid.Col = i
                 OutputDataGrid.CtlText = Str(m_dGRecall_b(i))
-                If cmdCheckRecord.Checked = 1 Then
+                If cmdCheckRecord.Checked = True Then
                     Write(4, m_dGRecall_b(i))
                 End If
 
@@ -439,6 +440,8 @@ Public Class RecallDataEntry
         If m_iGRecallBMFlag = 1 Then
 
         End If
+        iNumVectors = iNumVectors - 1
+        If m_iGInputFlag = 2 And iNumVectors > 0 Then GoTo nextvector
 
 ' Reached both after a normal pass and on EOF. File 2 is closed only in file-input mode.
 done:
