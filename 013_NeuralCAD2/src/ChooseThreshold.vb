@@ -9,7 +9,13 @@ Partial Public Class ChooseThreshold
     Private Sub cmdOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOk.Click
         Dim iopt As Boolean = True
 
-        ' Only the chosen flag is set to 1; other flags keep their earlier values.
+        ' Earlier choices are cleared, so only the chosen flag is set to 1.
+        m_iLinearFlag = 0
+        m_iRampFlag = 0
+        m_iStepFlag = 0
+        m_iLogisticFlag = 0
+        m_iTanhFlag = 0
+        m_iRatioSquaresFlag = 0
         If OptionLinear.Checked = iopt Then
             m_iLinearFlag = 1
             dGLinearSlope = LinearSlope.Text

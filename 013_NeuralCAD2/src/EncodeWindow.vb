@@ -410,12 +410,12 @@ Public Class EncodeWindow
 						dTemp = ips + theta(J)
 						f(J) = ThresholdValue(dTemp)
 					Next J
+					InputValuesGrid.Row = InputValuesGrid.Row + 1
+					InputNodesGrid.Row = InputNodesGrid.Row + 1
 					For J = 1 To n
 						InputValuesGrid.Col = J
-						InputValuesGrid.Row = InputValuesGrid.Row + 1
 						InputValuesGrid.CtlText = Format(b(L, J), "0.######")
 						InputNodesGrid.Col = J
-						InputNodesGrid.Row = InputNodesGrid.Row + 1
 						InputNodesGrid.CtlText = Format(b(L, J), "0.######")
 					Next J
 					IterationsGrid.Col = 1
@@ -429,9 +429,9 @@ Public Class EncodeWindow
 						dTemp = ips + Gamma(K1)
 						h(K1) = ThresholdValue(dTemp)
 					Next K1
+					OutputValuesGrid.Row = OutputValuesGrid.Row + 1
 					For K1 = 1 To NumOutputNodes
 						OutputValuesGrid.Col = K1
-						OutputValuesGrid.Row = OutputValuesGrid.Row + 1
 						OutputValuesGrid.CtlText = Format(h(K1), "0.######")
 					Next K1
 					For K1 = 1 To NumOutputNodes
@@ -447,9 +447,9 @@ Public Class EncodeWindow
 					For K1 = 1 To NumOutputNodes
 						x1(L, K1) = K(L, K1) - h(K1)
 					Next K1
+					ErrorValuesGrid.Row = ErrorValuesGrid.Row + 1
 					For K1 = 1 To NumOutputNodes
 						ErrorValuesGrid.Col = K1
-						ErrorValuesGrid.Row = ErrorValuesGrid.Row + 1
 						ErrorValuesGrid.CtlText = Format(Delta(L, K1), "0.000000")
 					Next K1
 					' Hidden errors t must be computed here, before the output weights are updated
@@ -474,11 +474,11 @@ Public Class EncodeWindow
 							w(J, K1) = w(J, K1) + w2(J, K1)
 						Next K1
 					Next J
+					OutputNodesGrid.Row = OutputNodesGrid.Row + 1
 					For K1 = 1 To NumOutputNodes
 						GammaDelta = c * Delta(L, K1)
 						Gamma(K1) = Gamma(K1) + GammaDelta
 						OutputNodesGrid.Col = K1
-						OutputNodesGrid.Row = OutputNodesGrid.Row + 1
 						OutputNodesGrid.CtlText = Format(Gamma(K1), "0.000000")
 					Next K1
 					For J = 1 To NumHiddenNodes
@@ -491,15 +491,16 @@ Public Class EncodeWindow
 							v(I, J) = v(I, J) + v2(I, J)
 						Next J
 					Next I
+					HiddenNodesGrid.Row = HiddenNodesGrid.Row + 1
 					For J = 1 To NumHiddenNodes
 						ThetaDelta = beta * t(J)
 						theta(J) = theta(J) + ThetaDelta
 						HiddenNodesGrid.Col = J
-						HiddenNodesGrid.Row = HiddenNodesGrid.Row + 1
 						HiddenNodesGrid.CtlText = Format(theta(J), "0.000000")
 					Next J
 				Next L
 				ErrorFlag = 1
+				OG_Error = 1
 				For L = 1 To NumPatterns
 					For K1 = 1 To NumOutputNodes
 						If Math.Abs(Delta(L, K1)) > X Then
@@ -533,6 +534,7 @@ Public Class EncodeWindow
 			Tlrnc = dGErrorThreshold
 			X_Main = m_sGInputVectorFile
 			ReDim Dv(n)
+			ReDim a(n)
 			ReDim w(n, n)
 			ReDim b(NumPatterns, n)
 			For J = 1 To n
@@ -557,13 +559,14 @@ Public Class EncodeWindow
 			InputValuesGrid.Row = 0
 			IterationsGrid.Row = 0
 			ErrorValuesGrid.Row = 0
+			iRepeat = 1
 			While iRepeat = 1
 				iRepeat = 0
 				For L = 1 To NumPatterns
+					InputValuesGrid.Row = InputValuesGrid.Row + 1
 					For J = 1 To n
-
+						a(J) = b(L, J)
 						InputValuesGrid.Col = J
-						InputValuesGrid.Row = InputValuesGrid.Row + 1
 						InputValuesGrid.CtlText = Format(b(L, J), "0.######")
 					Next J
 					IterationsGrid.Col = 1
@@ -575,7 +578,7 @@ Public Class EncodeWindow
 							For Idx = 1 To n
 								ips = ips + w(Idx, K1) * a(Idx)
 							Next Idx
-							Dv(K1) = b(L, J) - ips
+							Dv(K1) = b(L, K1) - ips
 							DEBG1 = c * a(J) * Dv(K1)
 							w(J, K1) = w(J, K1) + DEBG1
 						Next K1
@@ -589,9 +592,9 @@ Public Class EncodeWindow
 					For Idx = 1 To n
 						If Dv(Idx) > dTemp Then dTemp = Dv(Idx)
 					Next Idx
+					ErrorValuesGrid.Row = ErrorValuesGrid.Row + 1
 					For Idx = 1 To n
 						ErrorValuesGrid.Col = Idx
-						ErrorValuesGrid.Row = ErrorValuesGrid.Row + 1
 						ErrorValuesGrid.CtlText = Format(Dv(Idx), "0.000000")
 					Next Idx
 				Next L
@@ -681,9 +684,9 @@ Public Class EncodeWindow
 				For J = 1 To n
 					a(J) = b(L, J) / Norm
 				Next J
+				InputValuesGrid.Row = InputValuesGrid.Row + 1
 				For J = 1 To n
 					InputValuesGrid.Col = J
-					InputValuesGrid.Row = InputValuesGrid.Row + 1
 					InputValuesGrid.CtlText = Format(a(J), "0.######")
 				Next J
 				IterationsGrid.Col = 1
@@ -715,20 +718,20 @@ Public Class EncodeWindow
 							Outputvector(I) = a(I) - v(I, J)
 						Next I
 						ips = 0
-						For I = 0 To n - 1
+						For I = 1 To n
 							ips = ips + Outputvector(I) * Outputvector(I)
 						Next I
 						s = Math.Sqrt(ips)
-						If J = 0 Then
-							Weight_Difference(J) = s
+						If J = 1 Then
+							Weight_Difference(0) = s
 						End If
-						If Weight_Difference(J) < s And J > 0 Then
-							Weight_Difference(J) = s
+						If Weight_Difference(0) >= s And J > 0 Then
+							Weight_Difference(0) = s
 							fstar = J
 						End If
 					Next J
 					For I = 1 To n
-						AlphaTerm = alpha2(error1 * (a(I) - v(I, fstar)))
+						AlphaTerm = alpha2(error1) * (a(I) - v(I, fstar))
 						v(I, fstar) = v(I, fstar) + AlphaTerm
 					Next I
 					' After moving toward the input, the winning column is scaled back to unit
@@ -746,19 +749,20 @@ Public Class EncodeWindow
 						ips = ips + v(I, fstar) * a(I)
 					Next I
 					f(fstar) = ips
+					ErrorValuesGrid.Row = ErrorValuesGrid.Row + 1
 					For K1 = 1 To NumOutputNodes
+						OutVec(K1) = K(L, K1)
 						' Weight change is decay plus reinforcement. With beta 0.1, w 0.5,
 						' GammaRate 0.2, f 0.9 and OutVec 1, this gives -0.05 + 0.18 = 0.13.
 						DEBG1 = (-beta * w(fstar, K1)) + (GammaRate * f(fstar) * OutVec(K1))
 						w(fstar, K1) = w(fstar, K1) + DEBG1
 						ErrorValuesGrid.Col = K1
-						ErrorValuesGrid.Row = ErrorValuesGrid.Row + 1
 						ErrorValuesGrid.CtlText = Format(DEBG1, "0.000000")
 					Next K1
+					OutputValuesGrid.Row = OutputValuesGrid.Row + 1
 					For K1 = 1 To NumOutputNodes
 						OutputValuesGrid.Col = K1
-						OutputValuesGrid.Row = OutputValuesGrid.Row + 1
-						OutputValuesGrid.CtlText = Format(f(K1), "0.000000")
+						OutputValuesGrid.CtlText = Format(w(fstar, K1), "0.000000")
 					Next K1
 				Next error1
 			Next L
