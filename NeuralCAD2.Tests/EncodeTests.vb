@@ -73,9 +73,8 @@ Public Class EncodeTests
                 For I As Integer = 1 To 4
                     ips += w(I, K1) * p(I - 1)
                 Next
-                ' Within five times the tolerance: a pattern's error is checked before its last
-                ' update, later presentations move it, and only errors above +tolerance repeat.
-                Assert.InRange(ips, p(K1 - 1) - 0.05, p(K1 - 1) + 0.05)
+                ' Within twice the tolerance: a pattern's error is checked before its last update.
+                Assert.InRange(ips, p(K1 - 1) - 0.02, p(K1 - 1) + 0.02)
             Next
         Next
     End Sub

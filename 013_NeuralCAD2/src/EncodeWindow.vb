@@ -584,9 +584,7 @@ Public Class EncodeWindow
 						Next K1
 					Next J
 					For Idx = 1 To n
-						' The test is on the signed value, so a difference below -Tlrnc does not
-						' request another pass.
-						If Dv(Idx) > Tlrnc Then iRepeat = 1
+						If Math.Abs(Dv(Idx)) > Tlrnc Then iRepeat = 1
 					Next Idx
 					dTemp = 0
 					For Idx = 1 To n
