@@ -13,20 +13,6 @@ Public Class EncodeTests
         Return CDbl(grid.CtlText)
     End Function
 
-    ''' <summary>BSB and DA take their vectors on EncodeDataEntry2, inputs only.</summary>
-    Private Shared Function EnterInputs(ByVal inputs As Double()()) As EncodeWindow
-        Dim entry As New EncodeDataEntry2
-        entry.Show()
-        For L As Integer = 0 To inputs.Length - 1
-            If L > 0 Then entry.cmdAddVector.PerformClick()
-            For J As Integer = 0 To inputs(L).Length - 1
-                entry.InputGrid.Row = L + 2 : entry.InputGrid.Col = J + 2 : entry.InputGrid.CtlText = CStr(inputs(L)(J))
-            Next
-        Next
-        Answering(Sub() entry.cmdNext.PerformClick())
-        Return Shown(Of EncodeWindow)()
-    End Function
-
     ''' <summary>Answers ChooseThreshold with the given option, then OK.</summary>
     Private Shared Function Choosing(ByVal opt As Func(Of ChooseThreshold, RadioButton)) As Action(Of Form)
         Return Sub(f)
@@ -62,7 +48,7 @@ Public Class EncodeTests
         m_iEncodeBSBFlag = 1
         m_iGInputVectorSize = 4 : dGAlpha = 0.25 : dGErrorThreshold = 0.01
         Dim patterns As Double()() = {New Double() {1, 1, 1, 1}, New Double() {1, -1, 1, -1}, New Double() {1, 1, -1, -1}}
-        Dim window As EncodeWindow = EnterInputs(patterns)
+        Dim window As EncodeWindow = EnterTrainingData(patterns)
         Start(window)
         Assert.Equal(window.IterationsGrid.Rows, window.InputValuesGrid.Rows)
         Assert.Equal(window.IterationsGrid.Rows, window.ErrorValuesGrid.Rows)
@@ -108,7 +94,7 @@ Public Class EncodeTests
         Fresh()
         m_iEncodeDAFlag = 1
         m_iGInputVectorSize = 4
-        Dim window As EncodeWindow = EnterInputs({New Double() {1, -1, 1, -1}, New Double() {1, 1, -1, -1}})
+        Dim window As EncodeWindow = EnterTrainingData({New Double() {1, -1, 1, -1}, New Double() {1, 1, -1, -1}})
         Start(window)
         Dim wmatrix(,) As Integer = Field(window, "wmatrix")
         Assert.Equal({0, 0, 0, -2, 0, 0, -2, 0, 0, -2, 0, 0, -2, 0, 0, 0}, From J In Enumerable.Range(1, 4) From K1 In Enumerable.Range(1, 4) Select wmatrix(J, K1))

@@ -49,24 +49,30 @@ Friend Module Screens
     End Function
 
     ''' <summary>
-    ''' Types the training vectors into EncodeDataEntry as a user does (one row each, Add Vector
-    ''' between them), then Next: the files are written, Register is answered and EncodeWindow opens.
+    ''' Types the training vectors into the data entry screen as a user does (Add Vector for each
+    ''' one after the first, then one row each), then Next: the files are written, Register is
+    ''' answered and EncodeWindow opens. Without outputs the screen is EncodeDataEntry2 (BSB, DA).
     ''' </summary>
-    Public Function EnterTrainingData(ByVal inputs As Double()(), ByVal outputs As Double()()) As EncodeWindow
-        Dim entry As New EncodeDataEntry
+    Public Function EnterTrainingData(ByVal inputs As Double()(), Optional ByVal outputs As Double()() = Nothing) As EncodeWindow
+        Dim entry As Form = If(outputs Is Nothing, CType(New EncodeDataEntry2, Form), New EncodeDataEntry)
         entry.Show()
-        For L As Integer = 0 To inputs.Length - 1
-            If L > 0 Then entry.cmdAddVector.PerformClick()
-            For J As Integer = 0 To inputs(L).Length - 1
-                entry.InputGrid.Row = L + 2 : entry.InputGrid.Col = J + 2 : entry.InputGrid.CtlText = CStr(inputs(L)(J))
-            Next
-            For J As Integer = 0 To outputs(L).Length - 1
-                entry.OutputGrid.Row = L + 2 : entry.OutputGrid.Col = J + 2 : entry.OutputGrid.CtlText = CStr(outputs(L)(J))
-            Next
+        For L As Integer = 1 To inputs.Length - 1
+            CType(entry.Controls.Find("cmdAddVector", True)(0), Button).PerformClick()
         Next
-        Answering(Sub() entry.cmdNext.PerformClick())
+        TypeRows(entry, "InputGrid", inputs)
+        If outputs IsNot Nothing Then TypeRows(entry, "OutputGrid", outputs)
+        Answering(Sub() CType(entry.Controls.Find("cmdNext", True)(0), Button).PerformClick())
         Return Shown(Of EncodeWindow)()
     End Function
+
+    Private Sub TypeRows(ByVal entry As Form, ByVal sGrid As String, ByVal vectors As Double()())
+        Dim grid As AxubGridControl.AxubGrid = entry.Controls.Find(sGrid, True)(0)
+        For L As Integer = 0 To vectors.Length - 1
+            For J As Integer = 0 To vectors(L).Length - 1
+                grid.Row = L + 2 : grid.Col = J + 2 : grid.CtlText = CStr(vectors(L)(J))
+            Next
+        Next
+    End Sub
 
     ''' <summary>Answers the file dialog that a click opens with the given file.</summary>
     Public Sub Pick(ByVal dialog As FileDialog, ByVal sFile As String, ByVal click As Action)
