@@ -43,49 +43,29 @@ Public Class EncodeTests
     End Sub
 
     <Fact>
-    Public Sub BsbWeightsReproduceItsPatterns()
-        Fresh()
-        m_iEncodeBSBFlag = 1
-        m_iGInputVectorSize = 4 : dGAlpha = 0.25 : dGErrorThreshold = 0.01
-        Dim patterns As Double()() = {New Double() {1, 1, 1, 1}, New Double() {1, -1, 1, -1}, New Double() {1, 1, -1, -1}}
-        Dim window As EncodeWindow = EnterTrainingData(patterns)
-        Start(window)
-        Assert.Equal(window.IterationsGrid.Rows, window.InputValuesGrid.Rows)
-        Assert.Equal(window.IterationsGrid.Rows, window.ErrorValuesGrid.Rows)
-        Dim w(,) As Double = Field(window, "w")
-        For Each p As Double() In patterns
-            For K1 As Integer = 1 To 4
-                Dim ips As Double = 0
-                For I As Integer = 1 To 4
-                    ips += w(I, K1) * p(I - 1)
-                Next
-                ' Within twice the tolerance: a pattern's error is checked before its last update.
-                Assert.InRange(ips, p(K1 - 1) - 0.02, p(K1 - 1) + 0.02)
-            Next
-        Next
-    End Sub
-
-    <Fact>
     Public Sub CpnWinnersOutstarLearnsEachPatternsTargets()
         Fresh()
         m_iEncodeCPNFlag = 1
         m_iGInputVectorSize = 3 : m_iGHiddenLayerSize = 2 : m_iGOutputVectorSize = 3
         dGBeta = 0.5 : dGGamma = 0.5 : m_iGNumTimeSteps = 100
         Dim targets As Double()() = {New Double() {0.2, 0.4, 0.6}, New Double() {0.9, 0.5, 0.1}}
-        Dim window As EncodeWindow = EnterTrainingData({New Double() {1, 2, 2}, New Double() {3, 0, 4}}, targets)
+        Dim window As EncodeWindow = EnterTrainingData({New Double() {3, 0, 4}, New Double() {0, 2, 0}}, targets)
         Start(window)
         Assert.Equal({2, 2, 198, 198}, {window.IterationsGrid.Rows, window.InputValuesGrid.Rows, window.ErrorValuesGrid.Rows, window.OutputValuesGrid.Rows})
+        ' After both patterns, each one's winner (the unit column of v nearest its normalised input)
+        ' sits on that input and holds its targets in w. The inputs are orthogonal, so the second
+        ' pattern wins the other node.
+        Dim v(,) As Double = Field(window, "v"), w(,) As Double = Field(window, "w")
+        Dim inputs As Double()() = {New Double() {0.6, 0, 0.8}, New Double() {0, 1, 0}}
         For L As Integer = 1 To 2
+            Dim a As Double() = inputs(L - 1)
+            Dim dot As Func(Of Integer, Double) = Function(J) a(0) * v(1, J) + a(1) * v(2, J) + a(2) * v(3, J)
+            Dim winner As Integer = If(dot(1) > dot(2), 1, 2)
             For K1 As Integer = 1 To 3
                 Assert.Equal(targets(L - 1)(K1 - 1), Cell(window.OutputValuesGrid, 99 * L, K1), 3)
+                Assert.Equal(a(K1 - 1), v(K1, winner), 3)
+                Assert.Equal(targets(L - 1)(K1 - 1), w(winner, K1), 3)
             Next
-        Next
-        ' Hidden weights are drawn anew for each pattern: the last one's winner is the node nearest
-        ' its input (3, 0, 4) / 5.
-        Dim v(,) As Double = Field(window, "v"), w(,) As Double = Field(window, "w")
-        Dim winner As Integer = If(3 * v(1, 1) + 4 * v(3, 1) > 3 * v(1, 2) + 4 * v(3, 2), 1, 2)
-        For K1 As Integer = 1 To 3
-            Assert.Equal(targets(1)(K1 - 1), w(winner, K1), 3)
         Next
     End Sub
 

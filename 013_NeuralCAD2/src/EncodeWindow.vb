@@ -690,13 +690,8 @@ Public Class EncodeWindow
 				IterationsGrid.Col = 1
 				IterationsGrid.Row = IterationsGrid.Row + 1
 				IterationsGrid.CtlText = Str(L)
-				' Hidden weights are re-randomized for every pattern and each column is then
-				' scaled to unit length.
-				For J = 1 To n
-					For K1 = 1 To NumHiddenNodes
-						v(J, K1) = Rnd()
-					Next K1
-				Next J
+				' The hidden weights drawn at random before the pattern loop carry over from
+				' pattern to pattern; each column is scaled to unit length.
 				For J = 1 To NumHiddenNodes
 					ips = 0
 					For I = 1 To n
