@@ -34,4 +34,39 @@ Public Class SaveNetworkTests
         Assert.Equal(gamma(1), m_dGRecall_gamma(1), 12)
     End Sub
 
+    <Fact>
+    Public Sub BsbSavedWeightsReproduceItsPatternsInRecall()
+        Fresh()
+        m_iEncodeBSBFlag = 1
+        m_iGInputVectorSize = 4 : dGAlpha = 0.25 : dGErrorThreshold = 0.01
+        Dim patterns As Double()() = {New Double() {1, 1, 1, 1}, New Double() {1, -1, 1, -1}, New Double() {1, 1, -1, -1}}
+        Dim window As EncodeWindow = EnterTrainingData(patterns)
+        Answering(Sub() window.cmdStart.PerformClick())
+        Assert.Equal(window.IterationsGrid.Rows, window.InputValuesGrid.Rows)
+        Assert.Equal(window.IterationsGrid.Rows, window.ErrorValuesGrid.Rows)
+        Pick(window.cdlgSaveNetwork, Path.GetFullPath("bsb.net"), Sub() window.cmdSaveNetwork.PerformClick())
+
+        m_iGRecallBSBFlag = 1 : m_iGInputFlag = 1
+        Dim recall As New RecallDataEntry
+        recall.Show()
+        Pick(recall.cdlgNetworkPath, Path.GetFullPath("bsb.net"), Sub() recall.cmdBrowseNetwork.PerformClick())
+        For Each p As Double() In patterns
+            For I As Integer = 1 To 4
+                Dim weight_sum As Double = 0
+                For J As Integer = 1 To 4
+                    weight_sum += m_dGRecall_w(I, J) * p(J - 1)
+                Next
+                ' Within twice the tolerance: a pattern's error is checked before its last update.
+                Assert.InRange(weight_sum, p(I - 1) - 0.02, p(I - 1) + 0.02)
+                recall.InputDataGrid.Row = 1 : recall.InputDataGrid.Col = I : recall.InputDataGrid.CtlText = CStr(p(I - 1) / 2)
+            Next
+            ' The pattern's corner of the box recalls itself.
+            recall.cmdEnterData.PerformClick()
+            For I As Integer = 1 To 4
+                recall.OutputDataGrid.Row = 1 : recall.OutputDataGrid.Col = I
+                Assert.Equal(p(I - 1) / 2, Val(recall.OutputDataGrid.CtlText))
+            Next
+        Next
+    End Sub
+
 End Class

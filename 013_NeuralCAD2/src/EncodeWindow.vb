@@ -855,7 +855,7 @@ Public Class EncodeWindow
 	''' reads it back: the type tag, the sizes, then the weights, matrices row by row from index 1.
 	''' </summary>
 	Private Sub cmdSaveNetwork_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-		Dim J As Integer
+		Dim I, J As Integer
 
 		If cdlgSaveNetwork.ShowDialog() <> DialogResult.OK Then Exit Sub
 		FileOpen(3, cdlgSaveNetwork.FileName, OpenMode.Output)
@@ -871,7 +871,13 @@ Public Class EncodeWindow
 			Next J
 		ElseIf m_iEncodeBSBFlag = 1 Then
 			Write(3, "BSB", iG_n)
-			WriteRows(w, iG_n, iG_n)
+			' Training sums w(j, i) * a(j) into node i, recall sums W(i, j) * a(j): the columns of w
+			' are written as the rows recall reads.
+			For I = 1 To iG_n
+				For J = 1 To iG_n
+					Write(3, w(J, I))
+				Next J
+			Next I
 		ElseIf m_iEncodeCPNFlag = 1 Then
 			Write(3, "CPN", iG_n, iG_p, iG_q)
 			WriteRows(v, iG_n, iG_p)
