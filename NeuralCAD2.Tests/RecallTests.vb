@@ -22,7 +22,7 @@ Public Class RecallTests
     End Function
 
     ''' <summary>Types the input into row 1, clicks Enter Data and returns output row 1.</summary>
-    Private Function Typed(ByVal form As RecallDataEntry, ByVal ParamArray input As Double()) As Double()
+    Friend Shared Function Typed(ByVal form As RecallDataEntry, ByVal ParamArray input As Double()) As Double()
         For I As Integer = 1 To input.Length
             form.InputDataGrid.Row = 1 : form.InputDataGrid.Col = I : form.InputDataGrid.CtlText = CStr(input(I - 1))
         Next
@@ -30,7 +30,7 @@ Public Class RecallTests
         Return Output(form)
     End Function
 
-    Private Function Output(ByVal form As RecallDataEntry) As Double()
+    Private Shared Function Output(ByVal form As RecallDataEntry) As Double()
         Return Enumerable.Range(1, form.OutputDataGrid.Cols).Select(Function(J)
                                                                          form.OutputDataGrid.Row = 1 : form.OutputDataGrid.Col = J
                                                                          Return Val(form.OutputDataGrid.CtlText)

@@ -58,14 +58,10 @@ Public Class SaveNetworkTests
                 Next
                 ' Within twice the tolerance: a pattern's error is checked before its last update.
                 Assert.InRange(weight_sum, p(I - 1) - 0.02, p(I - 1) + 0.02)
-                recall.InputDataGrid.Row = 1 : recall.InputDataGrid.Col = I : recall.InputDataGrid.CtlText = CStr(p(I - 1) / 2)
             Next
             ' The pattern's corner of the box recalls itself.
-            recall.cmdEnterData.PerformClick()
-            For I As Integer = 1 To 4
-                recall.OutputDataGrid.Row = 1 : recall.OutputDataGrid.Col = I
-                Assert.Equal(p(I - 1) / 2, Val(recall.OutputDataGrid.CtlText))
-            Next
+            Dim corner As Double() = p.Select(Function(x) x / 2).ToArray()
+            Assert.Equal(corner, RecallTests.Typed(recall, corner))
         Next
     End Sub
 
