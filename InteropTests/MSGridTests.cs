@@ -50,7 +50,8 @@ namespace InteropTests
         }
 
         // The provider advises a sink per handler on the GridEvents connection point, the sink
-        // calls its handler, remove unadvises that sink, and Dispose unadvises the rest.
+        // calls its handler, remove unadvises that sink (and before any add does nothing), and
+        // Dispose unadvises the rest.
         [Fact]
         public void EventProviderAdvisesDeliversAndUnadvises()
         {
@@ -59,6 +60,7 @@ namespace InteropTests
             int clicks = 0;
             MSGrid.GridEvents_ClickEventHandler click = () => clicks++;
             MSGrid.GridEvents_KeyPressEventHandler press = (ref short k) => k = (short)(k + 1);
+            ConnectionPoints.Call(provider, "remove_Click", click);
             ConnectionPoints.Call(provider, "add_Click", click);
             ConnectionPoints.Call(provider, "add_KeyPress", press);
             Assert.Equal(typeof(MSGrid.GridEvents).GUID, cp.Points.Keys.Single());

@@ -38,7 +38,8 @@ namespace InteropTests
         }
 
         // The provider advises a sink on the control's __SCGrid connection point when a handler
-        // is added, the sink calls the handler, and remove and Dispose unadvise.
+        // is added, the sink calls the handler, and remove and Dispose unadvise; a remove with
+        // nothing left to remove does nothing.
         [Fact]
         public void SCGridEventProvider_DeliversAndUnadvises()
         {
@@ -56,6 +57,7 @@ namespace InteropTests
 
             ConnectionPoints.Call(provider, "remove_SearchResult", handler);
             Assert.Empty(points.Sinks);
+            ConnectionPoints.Call(provider, "remove_SearchResult", handler);
 
             ConnectionPoints.Call(provider, "add_SearchResult", handler);
             ConnectionPoints.Call(provider, "add_Click", new prjSCGrid.__SCGrid_ClickEventHandler(() => { }));

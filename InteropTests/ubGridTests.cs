@@ -92,6 +92,7 @@ namespace InteropTests
                 System.Reflection.BindingFlags.Instance | System.Reflection.BindingFlags.Public | System.Reflection.BindingFlags.NonPublic, null, new object[] { grid }, null);
             List<string> moves = new List<string>();
             ubGridControl.__ubGrid_RowColChangeEventHandler handler = (row, col) => moves.Add(row + "," + col);
+            ConnectionPoints.Call(provider, "remove_RowColChange", handler);
             ConnectionPoints.Call(provider, "add_RowColChange", handler);
             ((ubGridControl._ubGrid)grid).Row = 3;
             Assert.Equal(new[] { "1,1" }, moves);

@@ -80,7 +80,7 @@ namespace MSGrid
             {
                 // The count is taken before removal, so a value of one means the list is about to
                 // become empty.
-                int b = m_aEventSinkHelpers.Count;
+                int b = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 int c = 0;
                 if (0 < b)
                 {
@@ -150,7 +150,7 @@ namespace MSGrid
             Monitor.Enter((object)this);
             try
             {
-                int b = m_aEventSinkHelpers.Count;
+                int b = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 int c = 0;
                 if (0 < b)
                 {
@@ -217,7 +217,7 @@ namespace MSGrid
             Monitor.Enter((object)this);
             try
             {
-                int b = m_aEventSinkHelpers.Count;
+                int b = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 int c = 0;
                 if (0 < b)
                 {
@@ -282,7 +282,7 @@ namespace MSGrid
             Monitor.Enter((object)this);
             try
             {
-                int b = m_aEventSinkHelpers.Count;
+                int b = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 int c = 0;
                 if (0 < b)
                 {
@@ -347,7 +347,7 @@ namespace MSGrid
             Monitor.Enter((object)this);
             try
             {
-                int b = m_aEventSinkHelpers.Count;
+                int b = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 int c = 0;
                 if (0 < b)
                 {
@@ -412,7 +412,7 @@ namespace MSGrid
             Monitor.Enter((object)this);
             try
             {
-                int b = m_aEventSinkHelpers.Count;
+                int b = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 int c = 0;
                 if (0 < b)
                 {
@@ -477,7 +477,7 @@ namespace MSGrid
             Monitor.Enter((object)this);
             try
             {
-                int b = m_aEventSinkHelpers.Count;
+                int b = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 int c = 0;
                 if (0 < b)
                 {
@@ -542,7 +542,7 @@ namespace MSGrid
             Monitor.Enter((object)this);
             try
             {
-                int b = m_aEventSinkHelpers.Count;
+                int b = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 int c = 0;
                 if (0 < b)
                 {
@@ -607,7 +607,7 @@ namespace MSGrid
             Monitor.Enter((object)this);
             try
             {
-                int b = m_aEventSinkHelpers.Count;
+                int b = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 int c = 0;
                 if (0 < b)
                 {
@@ -671,7 +671,7 @@ namespace MSGrid
             Monitor.Enter((object)this);
             try
             {
-                int b = m_aEventSinkHelpers.Count;
+                int b = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 int c = 0;
                 if (0 < b)
                 {

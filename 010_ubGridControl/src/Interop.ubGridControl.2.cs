@@ -94,7 +94,7 @@ namespace ubGridControl
             {
                 // The count is read once. That is enough because the loop stops right after its
                 // only RemoveAt.
-                int tmp_EventSinkCount = m_aEventSinkHelpers.Count;
+                int tmp_EventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < tmp_EventSinkCount; i++)
                 {
                     __ubGrid_SinkHelper tmp_EventSinkHelper = (__ubGrid_SinkHelper)m_aEventSinkHelpers[i];
@@ -162,7 +162,7 @@ namespace ubGridControl
             System.Threading.Monitor.Enter(this);
             try
             {
-                int tmp_EventSinkCount = m_aEventSinkHelpers.Count;
+                int tmp_EventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < tmp_EventSinkCount; i++)
                 {
                     __ubGrid_SinkHelper tmp_EventSinkHelper = (__ubGrid_SinkHelper)m_aEventSinkHelpers[i];
@@ -220,7 +220,7 @@ namespace ubGridControl
             System.Threading.Monitor.Enter(this);
             try
             {
-                int tmp_EventSinkCount = m_aEventSinkHelpers.Count;
+                int tmp_EventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < tmp_EventSinkCount; i++)
                 {
                     __ubGrid_SinkHelper tmp_EventSinkHelper = (__ubGrid_SinkHelper)m_aEventSinkHelpers[i];
@@ -278,7 +278,7 @@ namespace ubGridControl
             System.Threading.Monitor.Enter(this);
             try
             {
-                int tmp_EventSinkCount = m_aEventSinkHelpers.Count;
+                int tmp_EventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < tmp_EventSinkCount; i++)
                 {
                     __ubGrid_SinkHelper tmp_EventSinkHelper = (__ubGrid_SinkHelper)m_aEventSinkHelpers[i];
@@ -335,7 +335,7 @@ namespace ubGridControl
             System.Threading.Monitor.Enter(this);
             try
             {
-                int tmp_EventSinkCount = m_aEventSinkHelpers.Count;
+                int tmp_EventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < tmp_EventSinkCount; i++)
                 {
                     __ubGrid_SinkHelper tmp_EventSinkHelper = (__ubGrid_SinkHelper)m_aEventSinkHelpers[i];
@@ -392,7 +392,7 @@ namespace ubGridControl
             System.Threading.Monitor.Enter(this);
             try
             {
-                int tmp_EventSinkCount = m_aEventSinkHelpers.Count;
+                int tmp_EventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < tmp_EventSinkCount; i++)
                 {
                     __ubGrid_SinkHelper tmp_EventSinkHelper = (__ubGrid_SinkHelper)m_aEventSinkHelpers[i];
@@ -449,7 +449,7 @@ namespace ubGridControl
             System.Threading.Monitor.Enter(this);
             try
             {
-                int tmp_EventSinkCount = m_aEventSinkHelpers.Count;
+                int tmp_EventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < tmp_EventSinkCount; i++)
                 {
                     __ubGrid_SinkHelper tmp_EventSinkHelper = (__ubGrid_SinkHelper)m_aEventSinkHelpers[i];
@@ -505,7 +505,7 @@ namespace ubGridControl
             System.Threading.Monitor.Enter(this);
             try
             {
-                int tmp_EventSinkCount = m_aEventSinkHelpers.Count;
+                int tmp_EventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < tmp_EventSinkCount; i++)
                 {
                     __ubGrid_SinkHelper tmp_EventSinkHelper = (__ubGrid_SinkHelper)m_aEventSinkHelpers[i];
@@ -563,7 +563,7 @@ namespace ubGridControl
             System.Threading.Monitor.Enter(this);
             try
             {
-                int tmp_EventSinkCount = m_aEventSinkHelpers.Count;
+                int tmp_EventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < tmp_EventSinkCount; i++)
                 {
                     __ubGrid_SinkHelper tmp_EventSinkHelper = (__ubGrid_SinkHelper)m_aEventSinkHelpers[i];
@@ -619,7 +619,7 @@ namespace ubGridControl
             System.Threading.Monitor.Enter(this);
             try
             {
-                int tmp_EventSinkCount = m_aEventSinkHelpers.Count;
+                int tmp_EventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < tmp_EventSinkCount; i++)
                 {
                     __ubGrid_SinkHelper tmp_EventSinkHelper = (__ubGrid_SinkHelper)m_aEventSinkHelpers[i];
@@ -676,7 +676,7 @@ namespace ubGridControl
             System.Threading.Monitor.Enter(this);
             try
             {
-                int tmp_EventSinkCount = m_aEventSinkHelpers.Count;
+                int tmp_EventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < tmp_EventSinkCount; i++)
                 {
                     __ubGrid_SinkHelper tmp_EventSinkHelper = (__ubGrid_SinkHelper)m_aEventSinkHelpers[i];
@@ -732,7 +732,7 @@ namespace ubGridControl
             System.Threading.Monitor.Enter(this);
             try
             {
-                int tmp_EventSinkCount = m_aEventSinkHelpers.Count;
+                int tmp_EventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < tmp_EventSinkCount; i++)
                 {
                     __ubGrid_SinkHelper tmp_EventSinkHelper = (__ubGrid_SinkHelper)m_aEventSinkHelpers[i];
@@ -788,7 +788,7 @@ namespace ubGridControl
             System.Threading.Monitor.Enter(this);
             try
             {
-                int tmp_EventSinkCount = m_aEventSinkHelpers.Count;
+                int tmp_EventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < tmp_EventSinkCount; i++)
                 {
                     __ubGrid_SinkHelper tmp_EventSinkHelper = (__ubGrid_SinkHelper)m_aEventSinkHelpers[i];
@@ -845,7 +845,7 @@ namespace ubGridControl
             System.Threading.Monitor.Enter(this);
             try
             {
-                int tmp_EventSinkCount = m_aEventSinkHelpers.Count;
+                int tmp_EventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < tmp_EventSinkCount; i++)
                 {
                     __ubGrid_SinkHelper tmp_EventSinkHelper = (__ubGrid_SinkHelper)m_aEventSinkHelpers[i];
@@ -901,7 +901,7 @@ namespace ubGridControl
             System.Threading.Monitor.Enter(this);
             try
             {
-                int tmp_EventSinkCount = m_aEventSinkHelpers.Count;
+                int tmp_EventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < tmp_EventSinkCount; i++)
                 {
                     __ubGrid_SinkHelper tmp_EventSinkHelper = (__ubGrid_SinkHelper)m_aEventSinkHelpers[i];
@@ -957,7 +957,7 @@ namespace ubGridControl
             System.Threading.Monitor.Enter(this);
             try
             {
-                int tmp_EventSinkCount = m_aEventSinkHelpers.Count;
+                int tmp_EventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < tmp_EventSinkCount; i++)
                 {
                     __ubGrid_SinkHelper tmp_EventSinkHelper = (__ubGrid_SinkHelper)m_aEventSinkHelpers[i];
@@ -1013,7 +1013,7 @@ namespace ubGridControl
             System.Threading.Monitor.Enter(this);
             try
             {
-                int tmp_EventSinkCount = m_aEventSinkHelpers.Count;
+                int tmp_EventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < tmp_EventSinkCount; i++)
                 {
                     __ubGrid_SinkHelper tmp_EventSinkHelper = (__ubGrid_SinkHelper)m_aEventSinkHelpers[i];
@@ -1069,7 +1069,7 @@ namespace ubGridControl
             System.Threading.Monitor.Enter(this);
             try
             {
-                int tmp_EventSinkCount = m_aEventSinkHelpers.Count;
+                int tmp_EventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < tmp_EventSinkCount; i++)
                 {
                     __ubGrid_SinkHelper tmp_EventSinkHelper = (__ubGrid_SinkHelper)m_aEventSinkHelpers[i];
