@@ -79,13 +79,11 @@ Public Class RecallTests
         Near({0, -1, 1}, Typed(form, 1, 1, 1))
 
         File.WriteAllText("bsb.txt", """BSB"",1,1,")
-        form.cdlgNetworkPath.FileName = Path.GetFullPath("bsb.txt")
-        Dim sMessage As String = ""
-        Answering(Sub() form.cmdBrowseNetwork.PerformClick(), Sub(f)
-                                                                 If f.GetType().Name = "MessageBoxForm" Then sMessage = Field(f, "msgbox_text")
-                                                                 f.DialogResult = DialogResult.OK
-                                                             End Sub)
-        Assert.Equal("Not correct network type!", sMessage)
+        Assert.Equal({"Not correct network type!"}, Pick(form.cdlgNetworkPath, Path.GetFullPath("bsb.txt"), Sub() form.cmdBrowseNetwork.PerformClick()))
+
+        ' A cancelled Browse loads nothing: the network in memory stays.
+        Assert.Empty(Pick(form.cdlgNetworkPath, Nothing, Sub() form.cmdBrowseNetwork.PerformClick()))
+        Near({0, -1, 1}, Typed(form, 1, 1, 1))
     End Sub
 
     <Fact>

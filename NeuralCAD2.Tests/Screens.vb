@@ -74,11 +74,23 @@ Friend Module Screens
         Next
     End Sub
 
-    ''' <summary>Answers the file dialog that a click opens with the given file.</summary>
-    Public Sub Pick(ByVal dialog As FileDialog, ByVal sFile As String, ByVal click As Action)
-        dialog.FileName = sFile
-        Answering(click, Sub(f) Descendants(f).OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick())
-    End Sub
+    ''' <summary>
+    ''' Answers the file dialog that a click opens with the given file, or with Cancel where sFile is
+    ''' Nothing, and each message box with OK. Returns the message boxes' texts.
+    ''' </summary>
+    Public Function Pick(ByVal dialog As FileDialog, ByVal sFile As String, ByVal click As Action) As List(Of String)
+        Dim messages As New List(Of String)
+        If sFile IsNot Nothing Then dialog.FileName = sFile
+        Answering(click, Sub(f)
+                             If f.GetType().Name = "MessageBoxForm" Then
+                                 messages.Add(Field(f, "msgbox_text"))
+                                 f.DialogResult = DialogResult.OK
+                             Else
+                                 Descendants(f).OfType(Of Button)().First(Function(b) If(sFile Is Nothing, b.Text = "Cancel", b.Text = "Save" OrElse b.Text = "Open")).PerformClick()
+                             End If
+                         End Sub)
+        Return messages
+    End Function
 
     Private Function Descendants(ByVal c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control)().SelectMany(Function(child) {child}.Concat(Descendants(child)))

@@ -201,8 +201,7 @@ Partial Class ChooseNetwork
         '
         'HelpProvider1
         '
-        Me.HelpProvider1.HelpNamespace = "C:\Documents and Settings\Owner\My Documents\Visual Studio Projects\NeuralCAD2\N" & _
-        "EURALCAD.CHM"
+        Me.HelpProvider1.HelpNamespace = System.IO.Path.Combine(Application.StartupPath, "NEURALCAD.CHM")
         '
         'Label2
         '

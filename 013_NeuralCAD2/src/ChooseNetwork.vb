@@ -30,6 +30,12 @@ Public Class ChooseNetwork
         Dim EncodeFAMForm As New EncodeFAM
         Dim EncodeBMForm As New EncodeBM
         Dim RecallDataEntryForm As New RecallDataEntry
+        ' Without an operation and a network type no screen would open, so the user is told and
+        ' this one stays.
+        If Not (ChoiceEncode.Checked Or ChoiceRecall.Checked) Or Not (ChoiceBPN.Checked Or ChoiceCPN.Checked Or ChoiceDA.Checked Or ChoiceBSB.Checked Or ChoiceFAM.Checked Or ChoiceBM.Checked) Then
+            MsgBox("Please choose a network type and an operation!")
+            Exit Sub
+        End If
         ' The form is hidden, not closed, so it stays alive behind the screen it opens.
         Me.Hide()
 
@@ -42,8 +48,7 @@ Public Class ChooseNetwork
             m_iGInputFlag = 2
         End If
 
-        ' Radio buttons in one group box are exclusive, so at most one network branch runs;
-        ' with nothing checked, no screen opens.
+        ' Radio buttons in one group box are exclusive, so exactly one network branch runs.
         If ChoiceEncode.Checked = TrueFlag Then
 
             If ChoiceBPN.Checked = TrueFlag Then

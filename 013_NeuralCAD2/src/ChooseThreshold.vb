@@ -9,6 +9,10 @@ Partial Public Class ChooseThreshold
     Private Sub cmdOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOk.Click
         Dim iopt As Boolean = True
 
+        ' A box of the chosen function without a number is reported, and the earlier choice stays.
+        If OptionLinear.Checked AndAlso Not EntriesAreNumbers(LinearSlope) Then Exit Sub
+        If OptionRamp.Checked AndAlso Not EntriesAreNumbers(RampBoundary) Then Exit Sub
+        If OptionStep.Checked AndAlso Not EntriesAreNumbers(StepUpperBoundary, StepLowerBoundary) Then Exit Sub
         ' Earlier choices are cleared, so only the chosen flag is set to 1.
         m_iLinearFlag = 0
         m_iRampFlag = 0

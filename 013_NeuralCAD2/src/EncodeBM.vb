@@ -24,6 +24,7 @@ Public Class EncodeBM
         Dim EncodeWindowForm As New EncodeWindow
         EncodeDataEntryForm = New EncodeDataEntry
         Dim LoadTFForm As New TrainingFiles
+        If Not EntriesAreNumbers(InputSize, HiddenSize, OutputSize, Alpha, ErrorThreshold, MaxIterations) Then Exit Sub
         m_iGInputVectorSize = InputSize.Text
         m_iGHiddenLayerSize = HiddenSize.Text
         m_iGOutputVectorSize = OutputSize.Text
@@ -33,6 +34,7 @@ Public Class EncodeBM
         ' ShowDialog blocks until the threshold form closes, so the flags below are read only
         ' after it closes.
         ThresholdForm.ShowDialog()
+        ThresholdForm.Dispose()
         If iGChangeParameters = fBool Then
             Me.Hide()
             EncodeWindowForm.Show()

@@ -228,8 +228,7 @@ Partial Public Class EncodeBPN
         '
         'HelpProvider1
         '
-        Me.HelpProvider1.HelpNamespace = "C:\Documents and Settings\Owner\My Documents\Visual Studio Projects\NeuralCAD2\NEU" & _
-        "RALCAD.CHM"
+        Me.HelpProvider1.HelpNamespace = System.IO.Path.Combine(Application.StartupPath, "NEURALCAD.CHM")
         '
         'EncodeBPN
         '

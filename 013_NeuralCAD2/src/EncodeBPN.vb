@@ -34,8 +34,9 @@ Public Class EncodeBPN
         Dim cE As New EncodeDataEntry
         Dim cT As New TrainingFiles
 
-        ' CInt and CDbl throw on blank or non-numeric text, leaving earlier globals already
-        ' overwritten; CInt rounds halves to even, so "2.5" becomes 2.
+        ' Blank or non-numeric text is reported before any global is set; CInt rounds halves to
+        ' even, so "2.5" becomes 2.
+        If Not EntriesAreNumbers(InputSize, HiddenSize, OutputSize, InputScale, OutputScale, Alpha, Beta, ErrorThreshold, MaxIterations) Then Exit Sub
         m_iGInputVectorSize = CInt(InputSize.Text)
         m_iGHiddenLayerSize = CInt(HiddenSize.Text)
         m_iGOutputVectorSize = CInt(OutputSize.Text)
@@ -47,6 +48,7 @@ Public Class EncodeBPN
         iGMaxIterations = CInt(MaxIterations.Text)
         ' Blocks until ChooseThreshold closes; the flags tested below are read only after it.
         cD.ShowDialog()
+        cD.Dispose()
         If iGChangeParameters = iFlag Then
             Me.Hide()
             cW.Show()

@@ -42,6 +42,7 @@ Public Class EncodeBSB
         Dim NewTrainingFiles As New TrainingFiles()
 
         ' The entries are stored before branching, so every path below sees the current values.
+        If Not EntriesAreNumbers(Alpha, InputSize, ErrorThreshold) Then Exit Sub
         dGAlpha = Alpha.Text
         m_iGInputVectorSize = InputSize.Text
         dGErrorThreshold = ErrorThreshold.Text

@@ -191,8 +191,7 @@ Partial Class EncodeCPN
         '
         'HelpProvider1
         '
-        Me.HelpProvider1.HelpNamespace = "C:\Documents and Settings\Owner\My Documents\Visual Studio Projects\NeuralCAD2\NEU" & _
-            "RALCAD.CHM"
+        Me.HelpProvider1.HelpNamespace = System.IO.Path.Combine(Application.StartupPath, "NEURALCAD.CHM")
         '
         'EncodeCPN
         '

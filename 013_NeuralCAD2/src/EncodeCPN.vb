@@ -57,6 +57,7 @@ Public Class EncodeCPN
         fTrainingFile = New TrainingFiles
 
         'Assign 
+        If Not EntriesAreNumbers(InputSize, HiddenSize, OutputSize, Beta, Gamma, NumberTimeSteps) Then Exit Sub
         m_iGInputVectorSize = CInt(InputSize.Text)
         m_iGHiddenLayerSize = CInt(HiddenSize.Text)
         m_iGOutputVectorSize = CInt(OutputSize.Text)

@@ -101,8 +101,7 @@ Partial Class EncodeDA
         '
         'HelpProvider1
         '
-        Me.HelpProvider1.HelpNamespace = "C:\Documents and Settings\Owner\My Documents\Visual Studio Projects\NeuralCAD2\NE" & _
-        "URALCAD.CHM"
+        Me.HelpProvider1.HelpNamespace = System.IO.Path.Combine(Application.StartupPath, "NEURALCAD.CHM")
         '
         'EncodeDA
         '

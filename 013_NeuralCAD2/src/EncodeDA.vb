@@ -34,6 +34,7 @@ Partial Public Class EncodeDA
 
 
         BoolValue = True
+        If Not EntriesAreNumbers(InputSize) Then Exit Sub
         m_iGInputVectorSize = InputSize.Text
 
 

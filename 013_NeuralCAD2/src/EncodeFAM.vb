@@ -44,7 +44,8 @@ Public Class EncodeFAM
         Dim TrainingFiles1 As New TrainingFiles
 
         ' CInt rounds decimal text to the nearest even number, so "2.5" gives 2; empty or
-        ' non-numeric text throws before any form changes.
+        ' non-numeric text is reported and this form stays shown.
+        If Not EntriesAreNumbers(SizeA, SizeB) Then Exit Sub
         m_iGInputVectorSize = CInt(SizeA.Text)
         m_iGOutputVectorSize = CInt(SizeB.Text)
 

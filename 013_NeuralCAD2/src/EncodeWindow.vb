@@ -166,6 +166,8 @@ Public Class EncodeWindow
 	''' </summary>
 	Private Sub cmdStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStart.Click
 		Randomize()
+		' A run whose read failed left its files open; they are closed so that this one can open them.
+		FileClose(1, 2)
 		'Vectors and patterns
 		Dim a() As Double                          'FAM, BPN, BSB & CPN
 		Dim b(,) As Double                         'BPN, BSB & CPN

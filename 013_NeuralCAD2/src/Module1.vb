@@ -3,7 +3,7 @@ Module Module1
     ''' The HELP_ constants below are the command values passed as wCommand. HELP_INDEX and
     ''' HELP_CONTENTS share the value 3, and HELP_SETINDEX and HELP_SETCONTENTS share the value 5.
     ''' </summary>
-    Public Declare Function WinHelp Lib "user32" Alias "WinHelpA" (ByVal WindowHdl As Long, ByVal lpHelpFile As String, ByVal wCommand As Long, ByVal dwData As Long) As Long
+    Public Declare Function WinHelp Lib "user32" Alias "WinHelpA" (ByVal WindowHdl As IntPtr, ByVal lpHelpFile As String, ByVal wCommand As Integer, ByVal dwData As IntPtr) As Integer
     Public Const HELP_INDEX = 3
     Public Const HELP_CONTENTS = &H3&
     Public Const HELP_HELPONHELP = 4
@@ -175,6 +175,20 @@ Module Module1
         dGStepLowerBoundary = -1.0#
     End Function
 
+    ''' <summary>
+    ''' True when every box holds a number. Otherwise the user is told and False is returned, so
+    ''' the screen stays open with the globals it sets unchanged.
+    ''' </summary>
+    Public Function EntriesAreNumbers(ByVal ParamArray boxes() As TextBox) As Boolean
+        For Each box As TextBox In boxes
+            If Not IsNumeric(box.Text) Then
+                MsgBox("Please enter a number in each box!")
+                Return False
+            End If
+        Next
+        Return True
+    End Function
+
     ' Check output vector form flag
     Public Function outvector_check() As Boolean
         If m_iGOutvectorFlag = 2 Then
@@ -260,7 +274,7 @@ Module Module1
         ElseIf (m_iTanhFlag = 1) Then
             ' Hyperbolic tangent, which gives 0 at arg = 0 and approaches plus or minus 1 as arg
             ' grows.
-            v = (Math.Exp(arg) - Math.Exp(-arg)) / (Math.Exp(arg) + Math.Exp(-arg))
+            v = Math.Tanh(arg)
         ElseIf (arg > 0.0) Then
             v = (arg * arg) / (1.0# + arg * arg)
         Else : v = 0.0#

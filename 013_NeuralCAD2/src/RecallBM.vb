@@ -18,7 +18,7 @@ Public Class RecallBM
     ''' The chosen path is shown in the box and also stored in the shared m_sGNetworkName.
     ''' </summary>
     Private Sub cmdBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBrowse.Click
-        cdlgInputFile.ShowDialog()
+        If cdlgInputFile.ShowDialog() <> DialogResult.OK Then Exit Sub
         InputPath.Text = cdlgInputFile.FileName
         m_sGNetworkName = InputPath.Text
     End Sub
@@ -41,6 +41,8 @@ Public Class RecallBM
     Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click
         Dim data As RecallDataEntry = New RecallDataEntry
         Dim files As TrainingFiles = New TrainingFiles
+        ' A path typed into the box counts as well as a browsed one.
+        m_sGNetworkName = InputPath.Text
         ' m_iGInputFlag picks the next screen: 1 opens data entry and 2 opens training files. Any
         ' other value leaves this form showing.
         If (m_iGInputFlag = 1) Then

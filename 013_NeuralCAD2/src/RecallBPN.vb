@@ -37,6 +37,8 @@ Public Class RecallBPN
         Dim DataEntry As New RecallDataEntry()
         Dim TrainingOptions As New TrainingFiles()
 
+        ' A path typed into the box counts as well as a browsed one.
+        m_sGNetworkName = InputPath.Text
         If m_iGInputFlag = 1 Then
             Me.Hide()
             DataEntry.Show()
@@ -48,12 +50,12 @@ Public Class RecallBPN
     End Sub
 
     ''' <summary>
-    ''' Only a path picked through Browse reaches m_sGNetworkName; text typed into the box is never
-    ''' read. On Cancel, FileName keeps its earlier value and still overwrites the box.
+    ''' A path picked through Browse reaches the box and m_sGNetworkName; Cancel leaves both as
+    ''' they were.
     ''' </summary>
     Private Sub cmdBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBrowse.Click
 
-        Me.cdlgInputFile.ShowDialog()
+        If Me.cdlgInputFile.ShowDialog() <> DialogResult.OK Then Exit Sub
         Me.InputPath.Text = Me.cdlgInputFile.FileName
 
         m_sGNetworkName = Me.InputPath.Text

@@ -30,11 +30,11 @@ Public Class RecallBSB
     End Sub
 
     ''' <summary>
-    ''' Only a browsed path sets m_sGNetworkName; typing in the box alone does not.
+    ''' A browsed path sets the box and m_sGNetworkName; Cancel leaves both as they were.
     ''' </summary>
     Private Sub cmdBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBrowse.Click
 
-        Me.cdlgInputFile.ShowDialog()
+        If Me.cdlgInputFile.ShowDialog() <> DialogResult.OK Then Exit Sub
         Me.InputPath.Text = Me.cdlgInputFile.FileName
 
         m_sGNetworkName = Me.InputPath.Text
@@ -42,14 +42,17 @@ Public Class RecallBSB
     End Sub
 
     ''' <summary>
-    ''' CDbl follows the current culture and throws on blank or non-numeric text, and all three
-    ''' values are stored before either next form is shown.
+    ''' CDbl follows the current culture; blank or non-numeric text is reported and this form stays
+    ''' shown. All three values are stored before either next form is shown, with the network path
+    ''' typed or browsed into the box.
     ''' </summary>
     Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click
         Dim DataEntry As New RecallDataEntry()
         Dim TrainingOptions As New TrainingFiles()
 
 
+        If Not EntriesAreNumbers(Beta, Gamma, ErrorThreshold) Then Exit Sub
+        m_sGNetworkName = InputPath.Text
         m_dGRecall_beta = CDbl(Beta.Text)
         m_dGGamma = CDbl(Gamma.Text)
         m_dGRecall_error = CDbl(ErrorThreshold.Text)

@@ -2,9 +2,9 @@ Public Class RecallCPN
     Inherits System.Windows.Forms.Form
     '-----------------------------------------
     Private Sub cmdBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBrowse.Click
-        cdlgInputFile.ShowDialog()
+        If cdlgInputFile.ShowDialog() <> DialogResult.OK Then Exit Sub
         InputPath.Text = cdlgInputFile.FileName
-        ' Only Browse sets m_sGNetworkName; a path typed into InputPath is not copied.
+        ' Next also copies a path typed into InputPath.
         m_sGNetworkName = InputPath.Text
     End Sub
     '-----------------------------------------
@@ -27,6 +27,7 @@ Public Class RecallCPN
     Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click
         Dim RecallDataEntry As New RecallDataEntry 'declare new form
         Dim TrainingFiles As New TrainingFiles  'declare new form
+        m_sGNetworkName = InputPath.Text
         ' 1 goes to data entry, 2 to training files; any other value leaves this form showing.
         If m_iGInputFlag = 1 Then
             Me.Hide() 'hide

@@ -309,8 +309,7 @@
         '
         'HelpProvider1
         '
-        Me.HelpProvider1.HelpNamespace = "C:\Documents and Settings\Owner\My Documents\Visual Studio Projects\NeuralCAD2\NEU" & _
-            "RALCAD.CHM"
+        Me.HelpProvider1.HelpNamespace = System.IO.Path.Combine(Application.StartupPath, "NEURALCAD.CHM")
         '
         'RecallDataEntry
         '

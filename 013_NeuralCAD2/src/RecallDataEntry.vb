@@ -34,6 +34,8 @@ Public Class RecallDataEntry
         Dim i, j, iNumVectors As Integer
         Dim bVectorIntegerFlag As Boolean = True
 
+        ' A click whose read failed left its files open; they are closed so that this one can open them.
+        FileClose(2, 3, 4)
         If m_iGInputFlag = 2 Then
             FileOpen(2, m_sGInputVectorFile, OpenMode.Input)
             ' Takes the first item of the input file, so the vector reads below start at the
@@ -240,9 +242,11 @@ nextvector:
             Next i
 
             'Kohonen
+            ' The first unit wins until a larger sum is found, so a winner is chosen even when no sum
+            ' is positive.
             max_weight = 0
             For i = 1 To m_iGRecall_p
-                If (m_dGRecall_b(i) > max_weight) Then
+                If (m_dGRecall_b(i) > max_weight Or i = 1) Then
                     max_weight = m_dGRecall_b(i)
                     jstar = i
                 End If
@@ -505,7 +509,7 @@ done:
     End Sub
     Private Sub cmdBrowseNetwork_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBrowseNetwork.Click
 
-        cdlgNetworkPath.ShowDialog()
+        If cdlgNetworkPath.ShowDialog() <> DialogResult.OK Then Exit Sub
         InputNetworkPath.Text = cdlgNetworkPath.FileName
         m_sGNetworkName = InputNetworkPath.Text
         cmdEnterData.Enabled = True
@@ -516,7 +520,7 @@ done:
 
     Private Sub cmdBrowseInputFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBrowseInputFile.Click
 
-        cdlgInputFilePath.ShowDialog()
+        If cdlgInputFilePath.ShowDialog() <> DialogResult.OK Then Exit Sub
         InputFilePath.Text = cdlgInputFilePath.FileName
         m_sGInputVectorFile = InputFilePath.Text
         cmdEnterData.Enabled = True
@@ -531,6 +535,8 @@ done:
     ''' On a wrong tag a message is shown and the file is still closed.
     ''' </summary>
     Function InitGrids()
+        ' A load that failed part way left file 1 open; it is closed so that this one can open it.
+        FileClose(1)
         If m_iGRecallBPNFlag = 1 Then
             Dim FileType As String
             Dim i, j As Integer

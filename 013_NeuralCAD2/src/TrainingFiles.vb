@@ -12,15 +12,15 @@ Public Class TrainingFiles
     End Sub
 
     Private Sub cmdBrowseIn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBrowseIn.Click
-        cdlgInputFile.ShowDialog()
+        If cdlgInputFile.ShowDialog() <> DialogResult.OK Then Exit Sub
         InputPath.Text = cdlgInputFile.FileName
-        ' The global is set from the text box, so both hold the same path.
+        ' The global is set from the text box, here and on Next, so both hold the same path.
         m_sGInputVectorFile = InputPath.Text
     End Sub
 
 
     Private Sub cmdBrowseOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBrowseOut.Click
-        cdlgOutputFile.ShowDialog()
+        If cdlgOutputFile.ShowDialog() <> DialogResult.OK Then Exit Sub
         OutputPath.Text = cdlgOutputFile.FileName
         m_sGOutputVectorFile = OutputPath.Text
     End Sub
@@ -75,6 +75,9 @@ Public Class TrainingFiles
         Dim frmWindowEncode As New EncodeWindow
         Dim frmWindowRecallDataEntry As New RecallDataEntry
 
+        ' Paths typed into the boxes count as well as browsed ones.
+        m_sGInputVectorFile = InputPath.Text
+        m_sGOutputVectorFile = OutputPath.Text
         ' All encode flags lead to the same window, and Show on an already visible form does
         ' nothing, so it opens once.
         If m_iEncodeBPNFlag = 1 Then frmWindowEncode.Show()
