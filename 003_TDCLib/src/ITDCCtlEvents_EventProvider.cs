@@ -19,18 +19,12 @@ namespace TDCLib
         private void Init()
         {
             UCOMIConnectionPoint pCP = null;
-            Guid handlerGUID;
-            {
-                unchecked
-                {
-                    // Interface ID in the byte layout that Guid(byte[]) expects, used to ask the
-                    // container for its connection point.
-                    byte[] bytearray = { (byte)0xc6, (byte)0x7b, (byte)0x3c, (byte)0x33, (byte)0xf, (byte)0x46, (byte)0xd0, (byte)0x11, (byte)0xbc, (byte)0x4, (byte)0x0, (byte)0x80, (byte)0xc7, (byte)0x5, (byte)0x5a, (byte)0x83 };
-                    handlerGUID = new Guid(bytearray);
-                }
-            }
+            // Interface ID in the byte layout that Guid(byte[]) expects, used to ask the
+            // container for its connection point.
+            byte[] bytearray = { 0xc6, 0x7b, 0x3c, 0x33, 0xf, 0x46, 0xd0, 0x11, 0xbc, 0x4, 0x0, 0x80, 0xc7, 0x5, 0x5a, 0x83 };
+            Guid handlerGUID = new Guid(bytearray);
             this.m_ConnectionPointContainer.FindConnectionPoint(ref handlerGUID, out pCP);
-            this.m_ConnectionPoint = ((UCOMIConnectionPoint)(pCP));
+            this.m_ConnectionPoint = pCP;
             this.m_aEventSinkHelpers = new ArrayList();
         }
 
@@ -49,12 +43,12 @@ namespace TDCLib
                 }
                 ITDCCtlEvents_SinkHelper sinkHelper = new ITDCCtlEvents_SinkHelper();
                 int cookie = 0;
-                this.m_ConnectionPoint.Advise(((object)(sinkHelper)), out cookie);
+                this.m_ConnectionPoint.Advise(sinkHelper, out cookie);
                 sinkHelper.m_dwCookie = cookie;
                 // Events arriving between Advise and this assignment hit a null delegate and are
                 // ignored.
                 sinkHelper.m_onreadystatechangeDelegate = handler;
-                this.m_aEventSinkHelpers.Add(((object)(sinkHelper)));
+                this.m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally
             {
@@ -82,7 +76,7 @@ namespace TDCLib
                         // Delegates compare by target and method, and only the first matching sink
                         // is removed per call.
                         if ((sinkHelper.m_onreadystatechangeDelegate != null)
-                                    && (sinkHelper.m_onreadystatechangeDelegate.Equals(((object)handler))))
+                                    && (sinkHelper.m_onreadystatechangeDelegate.Equals(handler)))
                         {
                             this.m_aEventSinkHelpers.RemoveAt(index);
                             this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
