@@ -949,7 +949,7 @@ namespace AxvsFlexLib
 			{
 				if(ocx==null)
 					throw new AxHost.InvalidActiveXStateException("CellPicture", AxHost.ActiveXInvokeKind.PropertyGet); 
-				return (Image)AxHost.GetPictureFromIPicture(ocx.CellPicture);
+				return AxHost.GetPictureFromIPicture(ocx.CellPicture);
 			}
 			set
 			{
@@ -1202,7 +1202,7 @@ namespace AxvsFlexLib
 			{
 				if(ocx==null)
 					throw new AxHost.InvalidActiveXStateException("Picture", AxHost.ActiveXInvokeKind.PropertyGet); 
-				return (Image)AxHost.GetPictureFromIPicture(ocx.Picture);
+				return AxHost.GetPictureFromIPicture(ocx.Picture);
 			}
 			set
 			{
@@ -1293,7 +1293,7 @@ namespace AxvsFlexLib
 			{
 				if(ocx==null)
 					throw new AxHost.InvalidActiveXStateException("MouseIcon", AxHost.ActiveXInvokeKind.PropertyGet); 
-				return (Image)AxHost.GetPictureFromIPicture(ocx.MouseIcon);
+				return AxHost.GetPictureFromIPicture(ocx.MouseIcon);
 			}
 			set
 			{
