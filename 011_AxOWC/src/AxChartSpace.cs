@@ -739,8 +739,8 @@ namespace AxOWC
         }
 
         /// <summary>
-        /// The Event suffix keeps these names apart from Control's inherited MouseUp, KeyDown,
-        /// Click and similar events.
+        /// DblClick needs no Event suffix: Control's inherited event of that kind is named
+        /// DoubleClick.
         /// </summary>
         public event IWebChartEvents_DblClickEventHandler DblClick
         {
