@@ -36,7 +36,7 @@ namespace ubGridControl
             // A failed lookup surfaces as an exception here, before either field is assigned. The
             // next add then tries Init again.
             m_ConnectionPointContainer.FindConnectionPoint(ref tmp_pGUID, out tmp_pCP);
-            m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)tmp_pCP;
+            m_ConnectionPoint = tmp_pCP;
             // Each Init creates a new list. The last remove nulls the old one, so helpers from an
             // earlier round of subscriptions never carry over.
             m_aEventSinkHelpers = new System.Collections.ArrayList();
