@@ -10,20 +10,20 @@ namespace MSGrid
         /// </summary>
         public void Finalize()
         {
-            Monitor.Enter((object)this);
+            Monitor.Enter(this);
             try
             {
                 if (m_ConnectionPoint != null)
                 {
-                    foreach (GridEvents_SinkHelper a in m_aEventSinkHelpers)
+                    foreach (GridEvents_SinkHelper helper in m_aEventSinkHelpers)
                     {
-                        m_ConnectionPoint.Unadvise(a.m_dwCookie);
+                        m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                     }
                 }
             }
             finally
             {
-                Monitor.Exit((object)this);
+                Monitor.Exit(this);
             }
         }
     }
