@@ -33,54 +33,54 @@ namespace MSGrid
         /// Events for which this helper has no delegate are dropped. This also covers calls that
         /// arrive before the delegate is assigned.
         /// </summary>
-        public void MouseUp(short a, short b, int c, int d)
+        public void MouseUp(short Button, short Shift, int X, int Y)
         {
             if (m_MouseUpDelegate != null)
             {
-                m_MouseUpDelegate(a, b, c, d);
+                m_MouseUpDelegate(Button, Shift, X, Y);
                 return;
             }
         }
-        public void MouseMove(short a, short b, int c, int d)
+        public void MouseMove(short Button, short Shift, int X, int Y)
         {
             if (m_MouseMoveDelegate != null)
             {
-                m_MouseMoveDelegate(a, b, c, d);
+                m_MouseMoveDelegate(Button, Shift, X, Y);
                 return;
             }
         }
-        public void MouseDown(short a, short b, int c, int d)
+        public void MouseDown(short Button, short Shift, int X, int Y)
         {
             if (m_MouseDownDelegate != null)
             {
-                m_MouseDownDelegate(a, b, c, d);
+                m_MouseDownDelegate(Button, Shift, X, Y);
                 return;
             }
         }
         /// <summary>
         /// Key arguments are passed by reference, so a handler's changes flow back to the control.
         /// </summary>
-        public void KeyUp(ref short a, ref short b)
+        public void KeyUp(ref short KeyCode, ref short Shift)
         {
             if (m_KeyUpDelegate != null)
             {
-                m_KeyUpDelegate(ref a, ref b);
+                m_KeyUpDelegate(ref KeyCode, ref Shift);
                 return;
             }
         }
-        public void KeyPress(ref short a)
+        public void KeyPress(ref short KeyAscii)
         {
             if (m_KeyPressDelegate != null)
             {
-                m_KeyPressDelegate(ref a);
+                m_KeyPressDelegate(ref KeyAscii);
                 return;
             }
         }
-        public void KeyDown(ref short a, ref short b)
+        public void KeyDown(ref short KeyCode, ref short Shift)
         {
             if (m_KeyDownDelegate != null)
             {
-                m_KeyDownDelegate(ref a, ref b);
+                m_KeyDownDelegate(ref KeyCode, ref Shift);
                 return;
             }
         }
