@@ -11,7 +11,7 @@ namespace MSGrid
     /// </summary>
     [ComImport()]
     [Guid("A8C3B720-0B5A-101B-B22E-00AA0037B2FC")]
-    [ClassInterface((short)0)]
+    [ClassInterface(ClassInterfaceType.None)]
     [ComSourceInterfaces("MSGrid.GridEvents\0\0")]
     [TypeLibType((short)38)]
     public class GridClass : IGridCtrl, Grid, GridEvents_Event
