@@ -561,7 +561,7 @@ namespace AxMSGrid
                     throw new AxHost.InvalidActiveXStateException("Picture", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 // AxHost converts the control's IPictureDisp into a managed Image on every read.
-                return ((Image)(AxHost.GetPictureFromIPicture(this.ocx.Picture)));
+                return AxHost.GetPictureFromIPicture(this.ocx.Picture);
             }
             set
             {
@@ -916,7 +916,7 @@ namespace AxMSGrid
                 {
                     throw new AxHost.InvalidActiveXStateException("MouseIcon", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return ((Image)(AxHost.GetPictureFromIPicture(this.ocx.MouseIcon)));
+                return AxHost.GetPictureFromIPicture(this.ocx.MouseIcon);
             }
             set
             {
