@@ -549,7 +549,7 @@ namespace AxMSGrid
         /// The control holds an OLE picture. Each read converts it back to an Image, so the getter
         /// may return a different object from the one last assigned.
         /// </summary>
-        [ComAliasName(@"StdType.IPictureDisp")]
+        [ComAliasName(@"stdole.IPictureDisp")]
         [DispId(21)]
         [DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
         public virtual Image Picture
@@ -814,7 +814,7 @@ namespace AxMSGrid
         [DispId(-512)]
         [DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
         [Browsable(true)]
-        [ComAliasName("StdType.IFontDisp")]
+        [ComAliasName("stdole.IFontDisp")]
         public override Font Font
         {
             get
@@ -905,7 +905,7 @@ namespace AxMSGrid
             }
         }
 
-        [ComAliasName(@"StdType.IPictureDisp")]
+        [ComAliasName(@"stdole.IPictureDisp")]
         [DispId(40)]
         [DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
         public virtual Image MouseIcon
