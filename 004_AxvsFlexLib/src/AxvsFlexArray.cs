@@ -4,7 +4,6 @@ using System.Runtime.InteropServices;
 using System.Drawing;
 using System.Windows.Forms;
 using System.Runtime.CompilerServices;
-using StdType = stdole;
 
 namespace AxvsFlexLib
 {
@@ -942,7 +941,7 @@ namespace AxvsFlexLib
 
 		[DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
 		[DispId(58)]
-		[System.Runtime.InteropServices.ComAliasNameAttribute("StdType.StdPicture")]
+		[System.Runtime.InteropServices.ComAliasNameAttribute("stdole.StdPicture")]
 		public virtual Image CellPicture
 		{
 			get
@@ -955,7 +954,7 @@ namespace AxvsFlexLib
 			{
 				if(ocx==null)
 					throw new AxHost.InvalidActiveXStateException("CellPicture", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.CellPicture = (StdType.StdPicture)AxHost.GetIPictureFromPicture(value);
+				ocx.CellPicture = (stdole.StdPicture)AxHost.GetIPictureFromPicture(value);
 			}
 		}
 
@@ -1195,7 +1194,7 @@ namespace AxvsFlexLib
 
 		[DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
 		[DispId(70)]
-		[System.Runtime.InteropServices.ComAliasNameAttribute("StdType.StdPicture")]
+		[System.Runtime.InteropServices.ComAliasNameAttribute("stdole.StdPicture")]
 		public virtual Image Picture
 		{
 			get
@@ -1208,7 +1207,7 @@ namespace AxvsFlexLib
 			{
 				if(ocx==null)
 					throw new AxHost.InvalidActiveXStateException("Picture", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.Picture = (StdType.StdPicture)AxHost.GetIPictureFromPicture(value);
+				ocx.Picture = (stdole.StdPicture)AxHost.GetIPictureFromPicture(value);
 			}
 		}
 
@@ -1286,7 +1285,7 @@ namespace AxvsFlexLib
 
 		[DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
 		[DispId(73)]
-		[System.Runtime.InteropServices.ComAliasNameAttribute("StdType.StdPicture")]
+		[System.Runtime.InteropServices.ComAliasNameAttribute("stdole.StdPicture")]
 		public virtual Image MouseIcon
 		{
 			get
@@ -1299,7 +1298,7 @@ namespace AxvsFlexLib
 			{
 				if(ocx==null)
 					throw new AxHost.InvalidActiveXStateException("MouseIcon", AxHost.ActiveXInvokeKind.PropertySet);
-				ocx.MouseIcon = (StdType.StdPicture)AxHost.GetIPictureFromPicture(value);
+				ocx.MouseIcon = (stdole.StdPicture)AxHost.GetIPictureFromPicture(value);
 			}
 		}
 
@@ -1506,7 +1505,7 @@ namespace AxvsFlexLib
 
 		[DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
 		[DispId(-512)]
-		[System.Runtime.InteropServices.ComAliasNameAttribute("StdType.StdFont")]
+		[System.Runtime.InteropServices.ComAliasNameAttribute("stdole.StdFont")]
 		[Browsable(true)]
 		public override Font Font
 		{
@@ -1520,7 +1519,7 @@ namespace AxvsFlexLib
 			{
 				base.Font = value; 
 				if(ocx!=null)
-					ocx.Font = (StdType.StdFont)AxHost.GetIFontFromFont(value);
+					ocx.Font = (stdole.StdFont)AxHost.GetIFontFromFont(value);
 			}
 		}
 

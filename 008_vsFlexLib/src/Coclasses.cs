@@ -241,7 +241,7 @@ namespace vsFlexLib
         /// </summary>
         [DispId(124)]
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
-        public extern virtual void CellBorder([ComAliasName("StdType.OLE_COLOR")] uint Color, short Left, short Top, short Right, short Bottom, short Vertical, short Horizontal);
+        public extern virtual void CellBorder([ComAliasName("stdole.OLE_COLOR")] uint Color, short Left, short Top, short Right, short Bottom, short Vertical, short Horizontal);
 
         [DispId(128)]
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
@@ -374,25 +374,25 @@ namespace vsFlexLib
         [DispId(27)]
         public extern virtual string Text { [return: MarshalAs(UnmanagedType.BStr)] [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [param: MarshalAs(UnmanagedType.BStr)] [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
 
-        [DispId(28), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(28), ComAliasName("stdole.OLE_COLOR")]
         public extern virtual uint BackColor { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
 
-        [DispId(29), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(29), ComAliasName("stdole.OLE_COLOR")]
         public extern virtual uint ForeColor { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
 
-        [DispId(30), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(30), ComAliasName("stdole.OLE_COLOR")]
         public extern virtual uint BackColorFixed { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
 
-        [DispId(31), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(31), ComAliasName("stdole.OLE_COLOR")]
         public extern virtual uint ForeColorFixed { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
 
-        [DispId(32), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(32), ComAliasName("stdole.OLE_COLOR")]
         public extern virtual uint BackColorSel { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
 
-        [DispId(33), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(33), ComAliasName("stdole.OLE_COLOR")]
         public extern virtual uint ForeColorSel { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
 
-        [DispId(34), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(34), ComAliasName("stdole.OLE_COLOR")]
         public extern virtual uint BackColorBkg { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
 
         [DispId(35)]
@@ -449,16 +449,16 @@ namespace vsFlexLib
         [DispId(51)]
         public extern virtual GridStyleSettings GridLinesFixed { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
 
-        [DispId(52), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(52), ComAliasName("stdole.OLE_COLOR")]
         public extern virtual uint GridColor { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
 
-        [DispId(53), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(53), ComAliasName("stdole.OLE_COLOR")]
         public extern virtual uint GridColorFixed { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
 
-        [DispId(54), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(54), ComAliasName("stdole.OLE_COLOR")]
         public extern virtual uint CellBackColor { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
 
-        [DispId(55), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(55), ComAliasName("stdole.OLE_COLOR")]
         public extern virtual uint CellForeColor { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
 
         [DispId(56)]
@@ -542,13 +542,13 @@ namespace vsFlexLib
         [DispId(78)]
         public extern virtual double Value { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
 
-        [DispId(6), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(6), ComAliasName("stdole.OLE_COLOR")]
         public extern virtual uint FloodColor { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
 
         [DispId(79)]
         public extern virtual short CellFloodPercent { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
 
-        [DispId(80), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(80), ComAliasName("stdole.OLE_COLOR")]
         public extern virtual uint CellFloodColor { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
 
         [DispId(81)]
@@ -572,7 +572,7 @@ namespace vsFlexLib
         [DispId(82)]
         public extern virtual OutlineBarSettings OutlineBar { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
 
-        [DispId(83), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(83), ComAliasName("stdole.OLE_COLOR")]
         public extern virtual uint TreeColor { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
 
         [DispId(84)]
@@ -611,7 +611,7 @@ namespace vsFlexLib
         [DispId(121)]
         public extern virtual bool MultiTotals { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
 
-        [DispId(122), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(122), ComAliasName("stdole.OLE_COLOR")]
         public extern virtual uint BackColorAlternate { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
 
         [DispId(123)]
@@ -629,7 +629,7 @@ namespace vsFlexLib
         [DispId(133)]
         public extern virtual TabBehaviorSettings TabBehavior { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
 
-        [DispId(134), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(134), ComAliasName("stdole.OLE_COLOR")]
         public extern virtual uint SheetBorder { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
 
         [DispId(136)]

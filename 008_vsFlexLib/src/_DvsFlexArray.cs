@@ -48,7 +48,7 @@ namespace vsFlexLib
         [DispId(0x62), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
         void DataRefresh();
         [DispId(0x7c), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
-        void CellBorder([ComAliasName("StdType.OLE_COLOR")] uint Color, short Left, short Top, short Right, short Bottom, short Vertical, short Horizontal);
+        void CellBorder([ComAliasName("stdole.OLE_COLOR")] uint Color, short Left, short Top, short Right, short Bottom, short Vertical, short Horizontal);
         [DispId(0x80), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
         void OleDrag();
         [DispId(0x81), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
@@ -215,19 +215,19 @@ namespace vsFlexLib
         int ColSel { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
         [DispId(0x1b)]
         string Text { [return: MarshalAs(UnmanagedType.BStr)] [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [param: MarshalAs(UnmanagedType.BStr)] [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
-        [DispId(0x1c), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(0x1c), ComAliasName("stdole.OLE_COLOR")]
         uint BackColor { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
-        [DispId(0x1d), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(0x1d), ComAliasName("stdole.OLE_COLOR")]
         uint ForeColor { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
-        [DispId(30), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(30), ComAliasName("stdole.OLE_COLOR")]
         uint BackColorFixed { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
-        [DispId(0x1f), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(0x1f), ComAliasName("stdole.OLE_COLOR")]
         uint ForeColorFixed { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
-        [DispId(0x20), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(0x20), ComAliasName("stdole.OLE_COLOR")]
         uint BackColorSel { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
-        [DispId(0x21), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(0x21), ComAliasName("stdole.OLE_COLOR")]
         uint ForeColorSel { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
-        [DispId(0x22), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(0x22), ComAliasName("stdole.OLE_COLOR")]
         uint BackColorBkg { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
         [DispId(0x23)]
         bool WordWrap { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
@@ -265,13 +265,13 @@ namespace vsFlexLib
         GridStyleSettings GridLines { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
         [DispId(0x33)]
         GridStyleSettings GridLinesFixed { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
-        [DispId(0x34), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(0x34), ComAliasName("stdole.OLE_COLOR")]
         uint GridColor { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
-        [DispId(0x35), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(0x35), ComAliasName("stdole.OLE_COLOR")]
         uint GridColorFixed { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
-        [DispId(0x36), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(0x36), ComAliasName("stdole.OLE_COLOR")]
         uint CellBackColor { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
-        [DispId(0x37), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(0x37), ComAliasName("stdole.OLE_COLOR")]
         uint CellForeColor { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
         [DispId(0x38)]
         AlignmentSettings CellAlignment { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
@@ -327,11 +327,11 @@ namespace vsFlexLib
         string ComboList { [return: MarshalAs(UnmanagedType.BStr)] [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [param: MarshalAs(UnmanagedType.BStr)] [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
         [DispId(0x4e)]
         double Value { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
-        [DispId(6), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(6), ComAliasName("stdole.OLE_COLOR")]
         uint FloodColor { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
         [DispId(0x4f)]
         short CellFloodPercent { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
-        [DispId(80), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(80), ComAliasName("stdole.OLE_COLOR")]
         uint CellFloodColor { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
         [DispId(0x51)]
         SubtotalPositionSettings SubtotalPosition { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
@@ -347,7 +347,7 @@ namespace vsFlexLib
         AppearanceSettings Appearance { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
         [DispId(0x52)]
         OutlineBarSettings OutlineBar { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
-        [DispId(0x53), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(0x53), ComAliasName("stdole.OLE_COLOR")]
         uint TreeColor { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
         [DispId(0x54)]
         short GridLineWidth { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
@@ -373,7 +373,7 @@ namespace vsFlexLib
         bool RightToLeft { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
         [DispId(0x79)]
         bool MultiTotals { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
-        [DispId(0x7a), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(0x7a), ComAliasName("stdole.OLE_COLOR")]
         uint BackColorAlternate { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
         [DispId(0x7b)]
         OwnerDrawSettings OwnerDraw { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
@@ -385,7 +385,7 @@ namespace vsFlexLib
         OleDropModeSettings OleDropMode { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
         [DispId(0x85)]
         TabBehaviorSettings TabBehavior { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
-        [DispId(0x86), ComAliasName("StdType.OLE_COLOR")]
+        [DispId(0x86), ComAliasName("stdole.OLE_COLOR")]
         uint SheetBorder { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
         [DispId(0x88)]
         bool AllowSelection { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] set; }
