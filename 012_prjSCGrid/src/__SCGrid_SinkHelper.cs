@@ -48,18 +48,18 @@ namespace prjSCGrid
     /// </summary>
     public int m_dwCookie;
     
-    public void SearchResult(short KeyCode, ref short CancelDisplay)
+    public void SearchResult(short IdSearch, ref short Pos)
     {
         // When a delegate is null, the event is dropped and ref arguments go back to the caller
         // unchanged. This applies to every forwarding method here.
-        if (m_SearchResultDelegate != null) m_SearchResultDelegate(KeyCode, ref CancelDisplay);
+        if (m_SearchResultDelegate != null) m_SearchResultDelegate(IdSearch, ref Pos);
         else 
             return;
     }
     
-    public void PopulateGrid(int RowCount, short SortColumn, short SortDirection)
+    public void PopulateGrid(int Offset, short StartRow, short EndRow)
     {
-        if (m_PopulateGridDelegate != null) m_PopulateGridDelegate(RowCount, SortColumn, SortDirection);
+        if (m_PopulateGridDelegate != null) m_PopulateGridDelegate(Offset, StartRow, EndRow);
         else 
             return;
     }
@@ -71,30 +71,30 @@ namespace prjSCGrid
             return;
     }
     
-    public void TextChange(short Location, short Length)
+    public void TextChange(short Row, short Col)
     {
-        if (m_TextChangeDelegate != null) m_TextChangeDelegate(Location, Length);
+        if (m_TextChangeDelegate != null) m_TextChangeDelegate(Row, Col);
         else 
             return;
     }
     
-    public void SplitCols(short Col)
+    public void SplitCols(short Cols)
     {
-        if (m_SplitColsDelegate != null) m_SplitColsDelegate(Col);
+        if (m_SplitColsDelegate != null) m_SplitColsDelegate(Cols);
         else 
             return;
     }
     
-    public void ScrollTrackCol(short col)
+    public void ScrollTrackCol(short Col)
     {
-        if (m_ScrollTrackColDelegate != null) m_ScrollTrackColDelegate(col);
+        if (m_ScrollTrackColDelegate != null) m_ScrollTrackColDelegate(Col);
         else 
             return;
     }
     
-    public void ScrollTrackRow(short row)
+    public void ScrollTrackRow(short Row)
     {
-        if (m_ScrollTrackRowDelegate != null) m_ScrollTrackRowDelegate(row);
+        if (m_ScrollTrackRowDelegate != null) m_ScrollTrackRowDelegate(Row);
         else 
             return;
     }
@@ -106,18 +106,18 @@ namespace prjSCGrid
             return;
     }
     
-    public void ResizeRow(short Row, ref short CancelDisplay)
+    public void ResizeRow(short Row, ref short NewHeight)
     {
-        // A handler can write to CancelDisplay, and the new value goes back through this method's
+        // A handler can write to NewHeight, and the new value goes back through this method's
         // ref parameter.
-        if (m_ResizeRowDelegate != null) m_ResizeRowDelegate(Row, ref CancelDisplay);
+        if (m_ResizeRowDelegate != null) m_ResizeRowDelegate(Row, ref NewHeight);
         else 
             return;
     }
     
-    public void ResizeCol(short Col, ref short CancelDisplay)
+    public void ResizeCol(short Col, ref short NewWidth)
     {
-        if (m_ResizeColDelegate != null) m_ResizeColDelegate(Col, ref CancelDisplay);
+        if (m_ResizeColDelegate != null) m_ResizeColDelegate(Col, ref NewWidth);
         else 
             return;
     }
@@ -231,70 +231,70 @@ namespace prjSCGrid
             return;
     }
     
-    public void CellDblClick(short Col, short Row)
+    public void CellDblClick(short Row, short Col)
     {
-        if (m_CellDblClickDelegate != null) m_CellDblClickDelegate(Col, Row);
+        if (m_CellDblClickDelegate != null) m_CellDblClickDelegate(Row, Col);
         else 
             return;
     }
     
-    public void CellClick(short Col, short Row)
+    public void CellClick(short Row, short Col)
     {
-        if (m_CellClickDelegate != null) m_CellClickDelegate(Col, Row);
+        if (m_CellClickDelegate != null) m_CellClickDelegate(Row, Col);
         else 
             return;
     }
     
-    public void CellChange(short Col, short Row, ref bool Cancel)
+    public void CellChange(short Row, short Col, ref bool bCancel)
     {
-        // Cancel goes back by reference, so a handler that sets it true sends true back out. If no
-        // handler is assigned, Cancel keeps whatever value the caller passed in.
-        if (m_CellChangeDelegate != null) m_CellChangeDelegate(Col, Row, ref Cancel);
+        // bCancel goes back by reference, so a handler that sets it true sends true back out. If no
+        // handler is assigned, bCancel keeps whatever value the caller passed in.
+        if (m_CellChangeDelegate != null) m_CellChangeDelegate(Row, Col, ref bCancel);
         else 
             return;
     }
     
-    public void CellOut(short Col, short Row)
+    public void CellOut(short Row, short Col)
     {
-        if (m_CellOutDelegate != null) m_CellOutDelegate(Col, Row);
+        if (m_CellOutDelegate != null) m_CellOutDelegate(Row, Col);
         else 
             return;
     }
     
-    public void CellOver(short Col, short Row)
+    public void CellOver(short Row, short Col)
     {
-        if (m_CellOverDelegate != null) m_CellOverDelegate(Col, Row);
+        if (m_CellOverDelegate != null) m_CellOverDelegate(Row, Col);
         else 
             return;
     }
     
-    public void BeforeCustom(short Col, short Row, ref short RowType, ref short ChildRow, ref short FullRow, ref short LastRow)
+    public void BeforeCustom(short Row, short Col, ref short x, ref short y, ref short Width, ref short Height)
     {
-        // Col and Row go in by value. RowType, ChildRow, FullRow and LastRow go back by reference,
+        // Row and Col go in by value. x, y, Width and Height go back by reference,
         // so whatever a handler writes to them reaches the caller.
-        if (m_BeforeCustomDelegate != null) m_BeforeCustomDelegate(Col, Row, ref RowType, ref ChildRow, ref FullRow, ref 
-            LastRow);
+        if (m_BeforeCustomDelegate != null) m_BeforeCustomDelegate(Row, Col, ref x, ref y, ref Width, ref 
+            Height);
         else 
             return;
     }
     
-    public void BeforeEdit(short Col, short Row)
+    public void BeforeEdit(short Row, short Col)
     {
-        if (m_BeforeEditDelegate != null) m_BeforeEditDelegate(Col, Row);
+        if (m_BeforeEditDelegate != null) m_BeforeEditDelegate(Row, Col);
         else 
             return;
     }
     
-    public void AfterEdit(short Col, short Row)
+    public void AfterEdit(short Row, short Col)
     {
-        if (m_AfterEditDelegate != null) m_AfterEditDelegate(Col, Row);
+        if (m_AfterEditDelegate != null) m_AfterEditDelegate(Row, Col);
         else 
             return;
     }
     
-    public void ADOInProgress(short Row, short Action)
+    public void ADOInProgress(short Value, short Max)
     {
-        if (m_ADOInProgressDelegate != null) m_ADOInProgressDelegate(Row, Action);
+        if (m_ADOInProgressDelegate != null) m_ADOInProgressDelegate(Value, Max);
         else 
             return;
     }
