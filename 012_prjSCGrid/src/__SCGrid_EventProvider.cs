@@ -32,11 +32,11 @@ namespace prjSCGrid
             UCOMIConnectionPoint pPoint = null;
             // This interface id must match the event interface the grid raises its events on, or
             // FindConnectionPoint finds no point.
-            Guid riid = new Guid(new byte[] { 13, 7, 2, 0x2f, 0x8d, 0x5f, 2, 0x45, 0x93, 170, 12, 0xb9, 0xb2, 0xa7, 2, 0xf5 });
+            Guid riid = typeof(__SCGrid).GUID;
             // If this call throws, neither field is assigned, so m_ConnectionPoint stays null and
             // the next add runs Init again.
             this.m_ConnectionPointContainer.FindConnectionPoint(ref riid, out pPoint);
-            this.m_ConnectionPoint = (UCOMIConnectionPoint) pPoint;
+            this.m_ConnectionPoint = pPoint;
             // A fresh list is correct here because the previous one was dropped only once it had
             // become empty.
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();
