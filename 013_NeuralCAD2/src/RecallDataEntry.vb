@@ -450,18 +450,12 @@ nextvector:
 ' Reached both after a normal pass and on EOF. File 2 is closed only in file-input mode.
 done:
         If m_iGInputFlag = 2 Then
-            Dim iaFiles(0) As Integer
-            iaFiles(0) = 2
-            FileClose(iaFiles)
+            FileClose(2)
             MsgBox("Done!")
         End If
 
         If (cmdCheckRecord.Checked = True) Then
-            Dim iaFiles(0) As Integer
-            iaFiles(0) = 3
-            FileClose(iaFiles)
-            iaFiles(0) = 4
-            FileClose(iaFiles)
+            FileClose(3, 4)
         End If
     End Sub
     Private Sub RecallDataEntry_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -588,9 +582,7 @@ done:
             Else
                 MsgBox("Not correct network type!")
             End If
-            Dim iaFiles(0) As Integer
-            iaFiles(0) = 1
-            FileClose(iaFiles)
+            FileClose(1)
         End If
 
         If m_iGRecallBSBFlag = 1 Then
@@ -624,9 +616,7 @@ done:
                 MsgBox("Not correct network type!")
             End If
 
-            Dim iaFiles(0) As Integer
-            iaFiles(0) = 1
-            FileClose(iaFiles)
+            FileClose(1)
         End If
 
         If m_iGRecallCPNFlag = 1 Then
@@ -668,9 +658,7 @@ done:
             Else
                 MsgBox("Not correct network type!")
             End If
-            Dim iaFiles(0) As Integer
-            iaFiles(0) = 1
-            FileClose(iaFiles)
+            FileClose(1)
         End If
 
         If m_iGRecallDAFlag = 1 Then
@@ -702,9 +690,7 @@ done:
             Else
                 MsgBox("Not correct network type!")
             End If
-            Dim iaFiles(0) As Integer
-            iaFiles(0) = 1
-            FileClose(iaFiles)
+            FileClose(1)
         End If
 
         'load network architecture file
@@ -738,9 +724,7 @@ done:
             Else
                 MsgBox("Not correct network type!")
             End If
-            Dim iaFiles(0) As Integer
-            iaFiles(0) = 1
-            FileClose(iaFiles)
+            FileClose(1)
         End If
 
         If m_iGRecallBMFlag = 1 Then
