@@ -32,7 +32,7 @@ Public Class RecallDataEntry
     End Sub
     Private Sub cmdEnterData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEnterData.Click
         Dim i, j, iNumVectors As Integer
-        Dim bVectorIntegerFlag As Boolean = True
+        Dim bForward As Boolean = True
 
         ' A click whose read failed left its files open; they are closed so that this one can open them.
         FileClose(2, 3, 4)
@@ -75,7 +75,7 @@ nextvector:
             Next i
 
             Dim k, n As Integer
-            Dim x_unscaled, weight_sum, y, output_value As Double
+            Dim weight_sum, y As Double
 
             'copy BPN input value
             For n = 1 To m_iGRecall_n
@@ -156,7 +156,6 @@ nextvector:
                 m_dGRecall_a(i) = BSBinput(i)
             Next i
 
-            Dim k, n As Integer
             Dim weight_sum, x_old, x_new As Double
 
             For i = 1 To m_iGRecall_n
@@ -278,7 +277,7 @@ nextvector:
             ' Integer storage rounds text or file values with banker's rounding, so 0.5 becomes 0
             ' and 1.5 becomes 2.
             Dim DAinput(m_iGRecall_n) As Integer
-            Dim k, weight_sum, n As Integer
+            Dim k, weight_sum As Integer
 
             For i = 1 To m_iGRecall_n
                 If m_iGInputFlag = 2 Then
@@ -334,9 +333,9 @@ nextvector:
         End If
         If m_iGRecallFAMFlag = 1 Then
             If FAMBackward.Checked = True Then
-                bVectorIntegerFlag = 0
+                bForward = False
             Else
-                bVectorIntegerFlag = 1
+                bForward = True
             End If
 
             Dim FAMinput() As Double
@@ -345,7 +344,7 @@ nextvector:
 
             ' Backward recall uses the transpose of w, so the input has p elements and the output
             ' has n.
-            If bVectorIntegerFlag = 0 Then
+            If bForward = False Then
                 k = m_iGRecall_p
 
                 ReDim FAMinput(m_iGRecall_p)
@@ -388,15 +387,14 @@ nextvector:
                 End If
             Next i
 
-            Dim l As Integer
-            Dim min_value, test_value, max_value As Double
+            Dim test_value, max_value As Double
 
             OutputDataGrid.Row = 1
 
             ' Max-min composition: each output is the largest min(input, weight) over the inputs.
             ' With inputs (0.3, 0.8) and a weight column (0.6, 0.5) the mins are 0.3 and 0.5, so
             ' the output is 0.5. Because max_value starts at 0, all-negative terms give 0.
-            If (bVectorIntegerFlag = True) Then
+            If (bForward = True) Then
                 For j = 1 To m_iGRecall_p
                     max_value = 0
                     For i = 1 To m_iGRecall_n
@@ -426,7 +424,7 @@ nextvector:
                 Next i
             End If
 
-            If (bVectorIntegerFlag = True) Then
+            If (bForward = True) Then
                 k = m_iGRecall_p
             Else
                 k = m_iGRecall_n
@@ -740,8 +738,6 @@ done:
     ''' outputs.
     ''' </summary>
     Private Sub FAMBackward_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FAMBackward.CheckedChanged
-
-        Dim bVectorIntegerFlag As Boolean = True
 
         If FAMBackward.Checked = True Then
             InputDataGrid.Cols = m_iGRecall_p
