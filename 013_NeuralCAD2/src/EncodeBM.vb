@@ -9,8 +9,8 @@ Public Class EncodeBM
 
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         'Cancel the program
-        Dim z As Integer = MsgBox("Are you sure you wish to exit?", 52, "Cancel")
-        If z = vbYes Then
+        Dim iResponse As Integer = MsgBox("Are you sure you wish to exit?", vbYesNo + vbExclamation, "Cancel")
+        If iResponse = vbYes Then
             Application.Exit()
         End If
     End Sub

@@ -12,10 +12,9 @@ Public Class EncodeCPN
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
 
         Dim iReturn As Integer
-        ' Style 52 gives Yes/No buttons with an exclamation icon, and a Yes answer returns 6.
-        iReturn = MsgBox("Are you sure you wish to exit?", 52, "Cancel")
+        iReturn = MsgBox("Are you sure you wish to exit?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, "Cancel")
         Select Case iReturn
-            Case 6
+            Case MsgBoxResult.Yes
                 ' Ends the whole application, including wizard forms that were only hidden.
                 Application.Exit()
         End Select

@@ -37,10 +37,10 @@ Private Sub cmdAddVector_Click(ByVal eventSender As System.Object, ByVal eventAr
     End Sub
 
 Private Sub cmdCancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCancel.Click
-        Dim m As Integer
-        ' 52 asks Yes/No with a warning icon; 6 means Yes. End stops the whole program at once.
-        m = MsgBox("Are you sure you wish to exit?", 52, "Cancel")
-        If m = 6 Then
+        Dim iResponse As Integer
+        ' End stops the whole program at once.
+        iResponse = MsgBox("Are you sure you wish to exit?", vbYesNo + vbExclamation, "Cancel")
+        If iResponse = vbYes Then
             End
         End If
     End Sub
