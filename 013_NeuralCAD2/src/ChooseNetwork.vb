@@ -21,8 +21,6 @@ Public Class ChooseNetwork
     'See text for more details
     '********************************************************
     Private Sub cmdNext_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdNext.Click
-        ' The 1 converts to True, so each test below is just Checked = True.
-        Dim TrueFlag As Boolean = 1
         Dim EncodeBPNForm As New EncodeBPN
         Dim EncodeCPNForm As New EncodeCPN
         Dim EncodeBSBForm As New EncodeBSB
@@ -40,43 +38,43 @@ Public Class ChooseNetwork
         Me.Hide()
 
         ' 1 means manual entry, 2 means file entry.
-        If ManualEntry.Checked = TrueFlag Then
+        If ManualEntry.Checked Then
             m_iGInputFlag = 1
         End If
 
-        If FileEntry.Checked = TrueFlag Then
+        If FileEntry.Checked Then
             m_iGInputFlag = 2
         End If
 
         ' Radio buttons in one group box are exclusive, so exactly one network branch runs.
-        If ChoiceEncode.Checked = TrueFlag Then
+        If ChoiceEncode.Checked Then
 
-            If ChoiceBPN.Checked = TrueFlag Then
+            If ChoiceBPN.Checked Then
                 m_iEncodeBPNFlag = 1
                 EncodeBPNForm.Show()
             End If
 
-            If ChoiceCPN.Checked = TrueFlag Then
+            If ChoiceCPN.Checked Then
                 m_iEncodeCPNFlag = 1
                 EncodeCPNForm.Show()
             End If
 
-            If ChoiceDA.Checked = TrueFlag Then
+            If ChoiceDA.Checked Then
                 m_iEncodeDAFlag = 1
                 EncodeDAForm.Show()
             End If
 
-            If ChoiceBSB.Checked = TrueFlag Then
+            If ChoiceBSB.Checked Then
                 m_iEncodeBSBFlag = 1
                 EncodeBSBForm.Show()
             End If
 
-            If ChoiceFAM.Checked = TrueFlag Then
+            If ChoiceFAM.Checked Then
                 m_iEncodeFAMFlag = 1
                 EncodeFAMForm.Show()
             End If
 
-            If ChoiceBM.Checked = TrueFlag Then
+            If ChoiceBM.Checked Then
                 m_iEncodeBMFlag = 1
                 EncodeBMForm.Show()
             End If
@@ -84,33 +82,33 @@ Public Class ChooseNetwork
 
 
         ' Every recall type opens the same entry screen; only the flag set differs.
-        If ChoiceRecall.Checked = TrueFlag Then
-            If ChoiceBPN.Checked = TrueFlag Then
+        If ChoiceRecall.Checked Then
+            If ChoiceBPN.Checked Then
                 m_iGRecallBPNFlag = 1
                 RecallDataEntryForm.Show()
             End If
 
-            If ChoiceCPN.Checked = TrueFlag Then
+            If ChoiceCPN.Checked Then
                 m_iGRecallCPNFlag = 1
                 RecallDataEntryForm.Show()
             End If
 
-            If ChoiceDA.Checked = TrueFlag Then
+            If ChoiceDA.Checked Then
                 m_iGRecallDAFlag = 1
                 RecallDataEntryForm.Show()
             End If
 
-            If ChoiceBSB.Checked = TrueFlag Then
+            If ChoiceBSB.Checked Then
                 m_iGRecallBSBFlag = 1
                 RecallDataEntryForm.Show()
             End If
 
-            If ChoiceFAM.Checked = TrueFlag Then
+            If ChoiceFAM.Checked Then
                 m_iGRecallFAMFlag = 1
                 RecallDataEntryForm.Show()
             End If
 
-            If ChoiceBM.Checked = TrueFlag Then
+            If ChoiceBM.Checked Then
                 m_iGRecallBMFlag = 1
                 RecallDataEntryForm.Show()
             End If

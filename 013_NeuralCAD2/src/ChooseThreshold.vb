@@ -7,8 +7,6 @@ Partial Public Class ChooseThreshold
     End Sub
 
     Private Sub cmdOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOk.Click
-        Dim iopt As Boolean = True
-
         ' A box of the chosen function without a number is reported, and the earlier choice stays.
         If OptionLinear.Checked AndAlso Not EntriesAreNumbers(LinearSlope) Then Exit Sub
         If OptionRamp.Checked AndAlso Not EntriesAreNumbers(RampBoundary) Then Exit Sub
@@ -20,26 +18,26 @@ Partial Public Class ChooseThreshold
         m_iLogisticFlag = 0
         m_iTanhFlag = 0
         m_iRatioSquaresFlag = 0
-        If OptionLinear.Checked = iopt Then
+        If OptionLinear.Checked Then
             m_iLinearFlag = 1
             dGLinearSlope = LinearSlope.Text
             GoTo fineOk
-        ElseIf OptionRamp.Checked = iopt Then
+        ElseIf OptionRamp.Checked Then
             m_iRampFlag = 1
             dGRampBoundary = RampBoundary.Text
             GoTo fineOk
-        ElseIf OptionStep.Checked = iopt Then
+        ElseIf OptionStep.Checked Then
             m_iStepFlag = 1
             dGStepUpperBoundary = StepUpperBoundary.Text
             dGStepLowerBoundary = StepLowerBoundary.Text
             GoTo fineOk
-        ElseIf OptionLogistic.Checked = iopt Then
+        ElseIf OptionLogistic.Checked Then
             m_iLogisticFlag = 1
             GoTo fineOk
-        ElseIf OptionTanh.Checked = iopt Then
+        ElseIf OptionTanh.Checked Then
             m_iTanhFlag = 1
             GoTo fineOk
-        ElseIf OptionRatioSquares.Checked = iopt Then
+        ElseIf OptionRatioSquares.Checked Then
             m_iRatioSquaresFlag = 1
             GoTo fineOk
         Else

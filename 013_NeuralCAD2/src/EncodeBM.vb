@@ -18,7 +18,6 @@ Public Class EncodeBM
     Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click
 
         'Move on to the Choose Threshold Form
-        Dim fBool As Boolean = True
         Dim ThresholdForm As New ChooseThreshold
         Dim EncodeDataEntryForm As EncodeDataEntry
         Dim EncodeWindowForm As New EncodeWindow
@@ -35,7 +34,7 @@ Public Class EncodeBM
         ' after it closes.
         ThresholdForm.ShowDialog()
         ThresholdForm.Dispose()
-        If iGChangeParameters = fBool Then
+        If iGChangeParameters Then
             Me.Hide()
             EncodeWindowForm.Show()
         Else

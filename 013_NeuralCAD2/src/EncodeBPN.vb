@@ -28,7 +28,6 @@ Public Class EncodeBPN
     End Sub
 
     Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click
-        Dim iFlag As Boolean = True
         Dim cD As New ChooseThreshold
         Dim cW As New EncodeWindow
         Dim cE As New EncodeDataEntry
@@ -49,7 +48,7 @@ Public Class EncodeBPN
         ' Blocks until ChooseThreshold closes; the flags tested below are read only after it.
         cD.ShowDialog()
         cD.Dispose()
-        If iGChangeParameters = iFlag Then
+        If iGChangeParameters Then
             Me.Hide()
             cW.Show()
         Else

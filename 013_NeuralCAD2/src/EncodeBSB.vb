@@ -35,8 +35,6 @@ Public Class EncodeBSB
 
     Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click
 
-        Dim bInputValuesEntered As Boolean = True 'check to see if user has entered the values
-
         Dim NewEncodeWindow As New EncodeWindow()
         Dim NewEncodeDataEntryForm As New EncodeDataEntry2()
         Dim NewTrainingFiles As New TrainingFiles()
@@ -48,9 +46,7 @@ Public Class EncodeBSB
         dGErrorThreshold = ErrorThreshold.Text
 
 
-        ' bInputValuesEntered is always True, so this branch runs only when iGChangeParameters
-        ' equals True.
-        If iGChangeParameters = bInputValuesEntered Then
+        If iGChangeParameters Then
             'This code is only executable if the user has attempted
             'to change the parameters using the Bldg Options menu
             'Otherwise, user would be going to EncodeDataEntry

@@ -35,9 +35,6 @@ Public Class EncodeCPN
     End Sub
     Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click
 
-        'Assign Boolean to True.
-        Dim bTrue As Boolean = True
-
         '
         'This procedure advances to either TrainNetwork or
         'EncodingDataEntry or Training Files, depending on
@@ -64,7 +61,7 @@ Public Class EncodeCPN
         dGGamma = CDbl(Gamma.Text)
         m_iGNumTimeSteps = CInt(NumberTimeSteps.Text)
 
-        If iGChangeParameters = bTrue Then
+        If iGChangeParameters Then
             'show fEncodeTrain here
             Me.Hide()
             fEncodeTrain.Show()

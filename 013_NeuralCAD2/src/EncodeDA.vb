@@ -27,20 +27,18 @@ Partial Public Class EncodeDA
 
     End Sub
     Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click
-        Dim BoolValue As Boolean
         Dim frmEncodeWindow As New EncodeWindow
         Dim frmDataEntry2 As New EncodeDataEntry2
         Dim frmEncodeTraining As New TrainingFiles
 
 
-        BoolValue = True
         If Not EntriesAreNumbers(InputSize) Then Exit Sub
         m_iGInputVectorSize = InputSize.Text
 
 
         ' The parameter window takes priority; the input flag is only checked when parameters are
         ' not being changed.
-        If iGChangeParameters = BoolValue Then
+        If iGChangeParameters Then
 
             Me.Hide()
             frmEncodeWindow.Show()

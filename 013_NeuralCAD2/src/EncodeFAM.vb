@@ -38,7 +38,6 @@ Public Class EncodeFAM
 
     Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click
 
-        Dim bValue As Boolean = True
         Dim EncodeWindow1 As New EncodeWindow
         Dim EncodeDataEntry1 As New EncodeDataEntry
         Dim TrainingFiles1 As New TrainingFiles
@@ -49,7 +48,7 @@ Public Class EncodeFAM
         m_iGInputVectorSize = CInt(SizeA.Text)
         m_iGOutputVectorSize = CInt(SizeB.Text)
 
-        If iGChangeParameters = bValue Then
+        If iGChangeParameters Then
             Me.Hide()
             EncodeWindow1.Show()
         Else
