@@ -12,26 +12,26 @@ Public Class EncodeBPN
     End Sub
 
     Private Sub cmdBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBack.Click
-        Dim cmdB As New ChooseNetwork
+        Dim ChooseNetworkForm As New ChooseNetwork
 
         Me.Hide()
-        cmdB.Show()
+        ChooseNetworkForm.Show()
     End Sub
 
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
-        Dim i As Integer
+        Dim iResponse As Integer
 
-        i = MsgBox("Are you sure you wish to exit?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, "Cancel")
-        If i = MsgBoxResult.Yes Then
+        iResponse = MsgBox("Are you sure you wish to exit?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, "Cancel")
+        If iResponse = MsgBoxResult.Yes Then
             Windows.Forms.Application.Exit()
         End If
     End Sub
 
     Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click
-        Dim cD As New ChooseThreshold
-        Dim cW As New EncodeWindow
-        Dim cE As New EncodeDataEntry
-        Dim cT As New TrainingFiles
+        Dim ThresholdForm As New ChooseThreshold
+        Dim EncodeWindowForm As New EncodeWindow
+        Dim DataEntryForm As New EncodeDataEntry
+        Dim TrainingFilesForm As New TrainingFiles
 
         ' Blank or non-numeric text is reported before any global is set; CInt rounds halves to
         ' even, so "2.5" becomes 2.
@@ -46,19 +46,19 @@ Public Class EncodeBPN
         dGErrorThreshold = CDbl(ErrorThreshold.Text)
         iGMaxIterations = CInt(MaxIterations.Text)
         ' Blocks until ChooseThreshold closes; the flags tested below are read only after it.
-        cD.ShowDialog()
-        cD.Dispose()
+        ThresholdForm.ShowDialog()
+        ThresholdForm.Dispose()
         If iGChangeParameters Then
             Me.Hide()
-            cW.Show()
+            EncodeWindowForm.Show()
         Else
             ' If the flag is neither 1 nor 2, this form stays shown and nothing opens.
             If m_iGInputFlag = 1 Then
-                cE.Show()
+                DataEntryForm.Show()
                 Me.Hide()
             End If
             If m_iGInputFlag = 2 Then
-                cT.Show()
+                TrainingFilesForm.Show()
                 Me.Hide()
             End If
         End If

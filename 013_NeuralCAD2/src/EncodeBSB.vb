@@ -16,9 +16,9 @@ Public Class EncodeBSB
 #End Region
 
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
-        Dim r As Integer
-        r = MsgBox("Are you sure you wish to exit?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, "Cancel")
-        If r = vbYes Then
+        Dim iResponse As Integer
+        iResponse = MsgBox("Are you sure you wish to exit?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, "Cancel")
+        If iResponse = vbYes Then
             ' Hidden forms keep the application running, so Exit is used to close them all.
             System.Windows.Forms.Application.Exit()
         End If

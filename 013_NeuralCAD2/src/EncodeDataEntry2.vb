@@ -46,25 +46,25 @@ Private Sub cmdCancel_Click(ByVal eventSender As System.Object, ByVal eventArgs 
     End Sub
 
     Private Sub cmdBack_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdBack.Click
-        Dim Form22 As New EncodeBPN
-        Dim Form23 As New EncodeCPN
-        Dim Form24 As New EncodeBSB
-        Dim Form25 As New EncodeDA
+        Dim frmBPN As New EncodeBPN
+        Dim frmCPN As New EncodeCPN
+        Dim frmBSB As New EncodeBSB
+        Dim frmDA As New EncodeDA
 
         If (m_iEncodeBPNFlag = 1) Then
-            Form22.Show()
+            frmBPN.Show()
         End If
 
         If (m_iEncodeCPNFlag = 1) Then
-            Form23.Show()
+            frmCPN.Show()
         End If
 
         If (m_iEncodeBSBFlag = 1) Then
-            Form24.Show()
+            frmBSB.Show()
         End If
 
         If (m_iEncodeDAFlag = 1) Then
-            Form25.Show()
+            frmDA.Show()
         End If
 
         If (m_iEncodeFAMFlag = 1) Then
@@ -76,27 +76,27 @@ Private Sub cmdCancel_Click(ByVal eventSender As System.Object, ByVal eventArgs 
     End Sub
 
     Private Sub cmdNext_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdNext.Click
-        Dim Form3 As New Register
-        Dim Form8 As New EncodeWindow
-        Dim Count1, Inputcount As Integer
+        Dim frmRegister As New Register
+        Dim frmEncodeWindow As New EncodeWindow
+        Dim iCol, iRow As Integer
 
         ' File gets the vector count, then each vector's values row by row; Val writes 0 for blank
         ' or non-numeric cells.
         FileOpen(1, m_sGInputVectorFile, OpenMode.Output)
         m_iGNumInputVectors = VectorCount
         Write(1, VectorCount)
-        For Inputcount = 1 To VectorCount
-            For Count1 = 2 To InputGrid.Cols
-                InputGrid.Row = Inputcount + 1
-                InputGrid.Col = Count1
+        For iRow = 1 To VectorCount
+            For iCol = 2 To InputGrid.Cols
+                InputGrid.Row = iRow + 1
+                InputGrid.Col = iCol
                 Write(1, Val(InputGrid.CtlText))
-            Next Count1
-        Next Inputcount
+            Next iCol
+        Next iRow
         FileClose(1)
 
         Me.Hide()
         ' Register is modal, so EncodeWindow opens only after it closes.
-        Form3.ShowDialog()
-        Form8.Show()
+        frmRegister.ShowDialog()
+        frmEncodeWindow.Show()
     End Sub
 End Class

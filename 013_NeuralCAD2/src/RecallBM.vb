@@ -32,10 +32,10 @@ Public Class RecallBM
     End Sub
 
     Private Sub cmdBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBack.Click
-        Dim data As ChooseNetwork = New ChooseNetwork
+        Dim ChooseNet As ChooseNetwork = New ChooseNetwork
         ' Hides this form rather than closing it, so it stays alive.
         Me.Hide()
-        data.Show()
+        ChooseNet.Show()
     End Sub
 
     Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click

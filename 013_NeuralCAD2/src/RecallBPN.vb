@@ -23,10 +23,10 @@ Public Class RecallBPN
     End Sub
 
     Private Sub cmdBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBack.Click
-        Dim OutputSelect As New ChooseNetwork()
+        Dim ChooseNet As New ChooseNetwork()
 
         Me.Hide()
-        OutputSelect.Show()
+        ChooseNet.Show()
     End Sub
 
     ''' <summary>
