@@ -184,9 +184,9 @@ Public Class EncodeWindow
 		'BPN Variables
 		Dim c As Double                            'BPN & BSB
 		Dim beta As Double                         'BPN & CPN
-		Dim M As Double
-		Dim Y As Double
-		Dim X As Double                            'BPN & CPN
+		Dim InputScale As Double
+		Dim OutputScale As Double
+		Dim ErrorThreshold As Double               'BPN & CPN
 		Dim iNumItr As Integer
 		Dim h() As Double
 		Dim G() As Double
@@ -217,7 +217,7 @@ Public Class EncodeWindow
 		Dim Weight_Difference() As Double
 
 		'BSB & CPN
-		Dim DEBG1 As Double
+		Dim WeightDelta As Double
 
 		'DA Variables
 		Dim D As Integer
@@ -232,7 +232,7 @@ Public Class EncodeWindow
 		'Sums, counters and loop indexes
 		Dim ips As Double
 		Dim dTemp As Double
-		Dim error1 As Integer
+		Dim iIteration As Integer
 		Dim I, J, K1, L, Idx As Integer
 
 		'######FAM ENCODING ######
@@ -315,11 +315,11 @@ Public Class EncodeWindow
 			iG_n = n
 			iG_p = NumHiddenNodes
 			iG_q = NumOutputNodes
-			M = dGInputScale
-			Y = dGOutputScale
+			InputScale = dGInputScale
+			OutputScale = dGOutputScale
 			c = dGAlpha
 			beta = dGBeta
-			X = dGErrorThreshold
+			ErrorThreshold = dGErrorThreshold
 			iNumItr = iGMaxIterations
 			X_Main = m_sGInputVectorFile
 			U_Main = m_sGOutputVectorFile
@@ -373,9 +373,9 @@ Public Class EncodeWindow
 					Input(1, b(J, K1))
 				Next K1
 				For K1 = 1 To n
-					' Inputs are divided by the input scale before training. With M = 10, a raw
-					' value of 7 becomes 0.7.
-					b(J, K1) = b(J, K1) / M
+					' Inputs are divided by the input scale before training. With InputScale = 10,
+					' a raw value of 7 becomes 0.7.
+					b(J, K1) = b(J, K1) / InputScale
 				Next K1
 			Next J
 			FileClose(1)
@@ -385,11 +385,11 @@ Public Class EncodeWindow
 					Input(2, K(J, K1))
 				Next K1
 				For K1 = 1 To NumOutputNodes
-					K(J, K1) = K(J, K1) / Y
+					K(J, K1) = K(J, K1) / OutputScale
 				Next K1
 			Next J
 			FileClose(2)
-			error1 = 0
+			iIteration = 0
 			ErrorFlag = 0
 			' Rows start at 0 so the first increment before a write lands in row 1.
 			InputValuesGrid.Row = 0
@@ -422,7 +422,7 @@ Public Class EncodeWindow
 					Next J
 					IterationsGrid.Col = 1
 					IterationsGrid.Row = IterationsGrid.Row + 1
-					IterationsGrid.CtlText = CStr(error1)
+					IterationsGrid.CtlText = CStr(iIteration)
 					For K1 = 1 To NumOutputNodes
 						ips = 0
 						For J = 1 To NumHiddenNodes
@@ -437,9 +437,9 @@ Public Class EncodeWindow
 						OutputValuesGrid.CtlText = Format(h(K1), "0.######")
 					Next K1
 					For K1 = 1 To NumOutputNodes
-						' G holds outputs scaled back to target units. With h = 0.5 and Y = 10, G
-						' = 5.
-						G(K1) = h(K1) * Y
+						' G holds outputs scaled back to target units. With h = 0.5 and
+						' OutputScale = 10, G = 5.
+						G(K1) = h(K1) * OutputScale
 					Next K1
 					For K1 = 1 To NumOutputNodes
 						' Output error term. With h = 0.8 and target 1, Delta = 0.8 * 0.2 * 0.2 =
@@ -505,20 +505,20 @@ Public Class EncodeWindow
 				OG_Error = 1
 				For L = 1 To NumPatterns
 					For K1 = 1 To NumOutputNodes
-						If Math.Abs(Delta(L, K1)) > X Then
+						If Math.Abs(Delta(L, K1)) > ErrorThreshold Then
 							ErrorFlag = 0
 						End If
 						OG_Error = OG_Error * ErrorFlag
 					Next K1
 				Next L
 				ErrorFlag = OG_Error
-				' The cap check runs after the error check and overrides it. Since error1 starts
-				' at 0 and is tested before it is incremented, iNumItr = 100 allows at most 102
-				' passes.
-				If error1 > iNumItr Then
+				' The cap check runs after the error check and overrides it. Since iIteration
+				' starts at 0 and is tested before it is incremented, iNumItr = 100 allows at
+				' most 102 passes.
+				If iIteration > iNumItr Then
 					ErrorFlag = 1
 				End If
-				error1 = error1 + 1
+				iIteration = iIteration + 1
 			End While
 			MsgBox("Done!")
 		End If
@@ -557,7 +557,7 @@ Public Class EncodeWindow
 				Next K1
 			Next J
 			FileClose(1)
-			error1 = 0
+			iIteration = 0
 			InputValuesGrid.Row = 0
 			IterationsGrid.Row = 0
 			ErrorValuesGrid.Row = 0
@@ -573,7 +573,7 @@ Public Class EncodeWindow
 					Next J
 					IterationsGrid.Col = 1
 					IterationsGrid.Row = IterationsGrid.Row + 1
-					IterationsGrid.CtlText = Str(error1)
+					IterationsGrid.CtlText = Str(iIteration)
 					For J = 1 To n
 						For K1 = 1 To n
 							ips = 0
@@ -581,8 +581,8 @@ Public Class EncodeWindow
 								ips = ips + w(Idx, K1) * a(Idx)
 							Next Idx
 							Dv(K1) = b(L, K1) - ips
-							DEBG1 = c * a(J) * Dv(K1)
-							w(J, K1) = w(J, K1) + DEBG1
+							WeightDelta = c * a(J) * Dv(K1)
+							w(J, K1) = w(J, K1) + WeightDelta
 						Next K1
 					Next J
 					For Idx = 1 To n
@@ -598,7 +598,7 @@ Public Class EncodeWindow
 						ErrorValuesGrid.CtlText = Format(Dv(Idx), "0.000000")
 					Next Idx
 				Next L
-				error1 = error1 + 1
+				iIteration = iIteration + 1
 			End While
 			MsgBox("Done!")
 		End If
@@ -615,7 +615,7 @@ Public Class EncodeWindow
 			iG_q = NumOutputNodes
 			beta = dGBeta
 			GammaRate = dGGamma
-			X = dGErrorThreshold
+			ErrorThreshold = dGErrorThreshold
 			NumTimeSteps = m_iGNumTimeSteps
 			X_Main = m_sGInputVectorFile
 			U_Main = m_sGOutputVectorFile
@@ -704,9 +704,9 @@ Public Class EncodeWindow
 						v(I, J) = v(I, J) / Norm
 					Next I
 				Next J
-				' The loop runs NumTimeSteps - 1 steps, so NumTimeSteps = 1 runs none. error1 is
-				' reused as the step counter that is passed to alpha2.
-				For error1 = 1 To NumTimeSteps - 1
+				' The loop runs NumTimeSteps - 1 steps, so NumTimeSteps = 1 runs none.
+				' iIteration is reused as the step counter that is passed to alpha2.
+				For iIteration = 1 To NumTimeSteps - 1
 					fstar = 0
 					For J = 1 To NumHiddenNodes
 						For I = 1 To n
@@ -726,7 +726,7 @@ Public Class EncodeWindow
 						End If
 					Next J
 					For I = 1 To n
-						AlphaTerm = alpha2(error1) * (a(I) - v(I, fstar))
+						AlphaTerm = alpha2(iIteration) * (a(I) - v(I, fstar))
 						v(I, fstar) = v(I, fstar) + AlphaTerm
 					Next I
 					' After moving toward the input, the winning column is scaled back to unit
@@ -749,17 +749,17 @@ Public Class EncodeWindow
 						OutVec(K1) = K(L, K1)
 						' Weight change is decay plus reinforcement. With beta 0.1, w 0.5,
 						' GammaRate 0.2, f 0.9 and OutVec 1, this gives -0.05 + 0.18 = 0.13.
-						DEBG1 = (-beta * w(fstar, K1)) + (GammaRate * f(fstar) * OutVec(K1))
-						w(fstar, K1) = w(fstar, K1) + DEBG1
+						WeightDelta = (-beta * w(fstar, K1)) + (GammaRate * f(fstar) * OutVec(K1))
+						w(fstar, K1) = w(fstar, K1) + WeightDelta
 						ErrorValuesGrid.Col = K1
-						ErrorValuesGrid.CtlText = Format(DEBG1, "0.000000")
+						ErrorValuesGrid.CtlText = Format(WeightDelta, "0.000000")
 					Next K1
 					OutputValuesGrid.Row = OutputValuesGrid.Row + 1
 					For K1 = 1 To NumOutputNodes
 						OutputValuesGrid.Col = K1
 						OutputValuesGrid.CtlText = Format(w(fstar, K1), "0.000000")
 					Next K1
-				Next error1
+				Next iIteration
 			Next L
 			MsgBox("Done!")
 		End If
