@@ -12,10 +12,9 @@ Public Class EncodeCPN
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
 
         Dim iReturn As Integer
-        ' Style 52 gives Yes/No buttons with an exclamation icon, and a Yes answer returns 6.
-        iReturn = MsgBox("Are you sure you wish to exit?", 52, "Cancel")
+        iReturn = MsgBox("Are you sure you wish to exit?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, "Cancel")
         Select Case iReturn
-            Case 6
+            Case MsgBoxResult.Yes
                 ' Ends the whole application, including wizard forms that were only hidden.
                 Application.Exit()
         End Select
@@ -35,9 +34,6 @@ Public Class EncodeCPN
 
     End Sub
     Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click
-
-        'Assign Boolean to True.
-        Dim bTrue As Boolean = True
 
         '
         'This procedure advances to either TrainNetwork or
@@ -65,7 +61,7 @@ Public Class EncodeCPN
         dGGamma = CDbl(Gamma.Text)
         m_iGNumTimeSteps = CInt(NumberTimeSteps.Text)
 
-        If iGChangeParameters = bTrue Then
+        If iGChangeParameters Then
             'show fEncodeTrain here
             Me.Hide()
             fEncodeTrain.Show()
